@@ -1,0 +1,5 @@
+Option Strict Off
+Option Explicit On
+Partial Friend Class Frm_Prog
+	Inherits System.Windows.Forms.Form
+End Class
