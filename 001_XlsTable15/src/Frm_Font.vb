@@ -18,8 +18,7 @@ ErrHandler:
 	End Sub
 	
 	Private Sub Cmd_Cancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cmd_Cancel.Click
-
- 
+		Me.Close()
 	End Sub
 	
 	Private Sub Cmd_OK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cmd_OK.Click
