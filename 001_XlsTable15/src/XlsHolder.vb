@@ -34,6 +34,11 @@ Friend Class XlsHolder
 
     Private Sub Btn_Options_Click(ByVal Ctrl As CommandBarButton, ByRef CancelDefault As Boolean) Handles Btn_Options.Click
         Call New Frm_Setup().ShowDialog()
+        ' Frm_Setup ends by hiding itself, and under Mono a dialog that ends so leaves the other
+        ' windows disabled.
+        For Each Window As Form In System.Windows.Forms.Application.OpenForms
+            Window.Enabled = True
+        Next
     End Sub
 
     Private Sub Btn_Font_Click(ByVal Ctrl As CommandBarButton, ByRef CancelDefault As Boolean) Handles Btn_Font.Click

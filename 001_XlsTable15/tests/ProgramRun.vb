@@ -40,18 +40,32 @@ Module ProgramRun
         Dim Boxes As New Timer With {.Interval = 50}
         AddHandler Boxes.Tick, AddressOf CloseMessageBoxes
         Boxes.Start()
+        Dim Watchdog As New Timer With {.Interval = 10000}
+        AddHandler Watchdog.Tick, Sub()
+                                      Watchdog.Stop()
+                                      If Failure Is Nothing Then Failure = New TimeoutException("A dialog stayed open.")
+                                      For Each Dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).Reverse().ToList()
+                                          Dialog.Close()
+                                      Next
+                                  End Sub
+        Watchdog.Start()
         Later(Sub()
                   Try
                       Steps()
                   Finally
-                      For Each Open As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
-                          Open.Close()
-                      Next
+                      CloseAll()
                   End Try
               End Sub)
         CommonModule.Main()
         Boxes.Dispose()
+        Watchdog.Dispose()
         If Failure IsNot Nothing Then ExceptionDispatchInfo.Capture(Failure).Throw()
+    End Sub
+
+    Private Sub CloseAll()
+        For Each Open As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).Reverse().ToList()
+            Open.Close()
+        Next
     End Sub
 
     ''' <summary>Runs an action from the message loop, once the current one is waiting.</summary>
@@ -76,6 +90,8 @@ Module ProgramRun
                                   If Dialog Is Nothing Then Exit Sub
                                   Poll.Dispose()
                                   Try
+                                      Dialog.Activate()
+                                      Application.DoEvents()
                                       Action(Dialog)
                                   Catch ex As Exception
                                       If Failure Is Nothing Then Failure = ex
@@ -91,5 +107,19 @@ Module ProgramRun
             Messages.Add(CStr(TextField.GetValue(Box)))
             Box.DialogResult = Answer
         Next
+    End Sub
+End Module
+
+Module Events
+    ''' <summary>Raises a control's event as a person's click, key or focus change would (OnClick, OnLeave...).</summary>
+    Public Sub Raise(ByVal Target As Control, ByVal EventName As String, Optional ByVal Args As EventArgs = Nothing)
+        GetType(Control).GetMethod("On" & EventName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {If(Args, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>Types a command into the CAD window's command line.</summary>
+    Public Sub CadCommand(ByVal Command As String)
+        Dim Line As Control = Application.OpenForms.OfType(Of CadWindow)().Single().Controls("Txt_Command")
+        Line.Text = Command
+        Raise(Line, "KeyDown", New KeyEventArgs(Keys.Enter))
     End Sub
 End Module

@@ -8,4 +8,21 @@ Public Class StartTests
                        Assert.Contains("XlsTable15 registered.", CadLog)
                    End Sub)
     End Sub
+
+    <Fact>
+    Public Sub SendMsgReachesTheCad()
+        RunProgram(Sub()
+                       m_Frm_Msg.Cmd_SendMsg.PerformClick()
+                       Assert.Contains("Hello,World!", CadLog)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingTheMessageWindowQuitsExcelAndEnds()
+        RunProgram(Sub()
+                       m_Frm_Msg.Close()
+                       Assert.False(oXL.XlsApp.Visible)
+                       Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) f.Text = "Excel - Book1")
+                   End Sub)
+    End Sub
 End Class
