@@ -24,6 +24,17 @@ Module CommonModule
         Public bInheritHandle As Integer
     End Structure
 
+    Public Structure BlkTag
+        Public BlockName As String
+        Public TagArray() As String
+    End Structure
+
+    ' Lists for the Insert Function dialog, used from index 1.
+    Public BlkTagArray(0) As BlkTag
+    Public LayerArray() As String = {""}
+    Public AreaEntsArray() As String = {"", "Circle", "Polyline"}
+    Public LengthEntsArray() As String = {"", "Line", "Circle", "Polyline"}
+
     Public oXL As XlsHolder
     Public m_Frm_Msg As Frm_Msg
 
@@ -111,6 +122,47 @@ Module CommonModule
         End If
         SendMessage(mainHandle, Msg, CLng(m_Frm_Msg.Txt_Function.Handle), CLng(m_Frm_Msg.Txt_List.Handle))
         Return m_Frm_Msg.List_Result.Items.Cast(Of Object)().Any(Function(Item) CStr(Item) <> "")
+    End Function
+
+    ''' <summary>The arguments of a formula Name(a,b,...) that has Count of them, or Nothing.</summary>
+    Private Function FormulaArgs(ByVal Formula As String, ByVal Name As String, ByVal Count As Integer) As String()
+        Dim Head As String = Name & "("
+        If StrComp(Strings.Left(Formula, Len(Head)), Head, CompareMethod.Text) <> 0 Or Strings.Right(Formula, 1) <> ")" Then Return Nothing
+        Dim Args() As String = Split(Mid(Formula, Len(Head) + 1, Len(Formula) - Len(Head) - 1), ",")
+        Return If(Args.Length = Count, Args, Nothing)
+    End Function
+
+    ''' <summary>Takes AttCount(block,layer,tag,value) apart.</summary>
+    Public Function AttFormulaParse(ByVal Formula As String, ByRef Block As String, ByRef Layer As String, ByRef Tag As String, ByRef Value As String) As Boolean
+        Dim Args() As String = FormulaArgs(Formula, "AttCount", 4)
+        If Args Is Nothing Then Return False
+        Block = Args(0) : Layer = Args(1) : Tag = Args(2) : Value = Args(3)
+        Return True
+    End Function
+
+    ''' <summary>Takes BlockCount(block,layer) apart.</summary>
+    Public Function BlockFormulaParse(ByVal Formula As String, ByRef Block As String, ByRef Layer As String) As Boolean
+        Dim Args() As String = FormulaArgs(Formula, "BlockCount", 2)
+        If Args Is Nothing Then Return False
+        Block = Args(0) : Layer = Args(1)
+        Return True
+    End Function
+
+    ''' <summary>Takes Area(entity,layer,factor) apart.</summary>
+    Public Function AreaFormulaParse(ByVal Formula As String, ByRef Entity As String, ByRef Layer As String, ByRef Factor As String) As Boolean
+        Return MeasureFormulaParse(Formula, "Area", Entity, Layer, Factor)
+    End Function
+
+    ''' <summary>Takes Length(entity,layer,factor) apart.</summary>
+    Public Function LengthFormulaParse(ByVal Formula As String, ByRef Entity As String, ByRef Layer As String, ByRef Factor As String) As Boolean
+        Return MeasureFormulaParse(Formula, "Length", Entity, Layer, Factor)
+    End Function
+
+    Private Function MeasureFormulaParse(ByVal Formula As String, ByVal Name As String, ByRef Entity As String, ByRef Layer As String, ByRef Factor As String) As Boolean
+        Dim Args() As String = FormulaArgs(Formula, Name, 3)
+        If Args Is Nothing Then Return False
+        Entity = Args(0) : Layer = Args(1) : Factor = Args(2)
+        Return True
     End Function
 
     ''' <summary>The selection when Flag is False, the active sheet's used range when it is True.</summary>

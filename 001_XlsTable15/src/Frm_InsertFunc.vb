@@ -4,7 +4,7 @@ Imports Microsoft.VisualBasic.Compatibility
 Imports VB = Microsoft.VisualBasic
 Friend Class Frm_InsertFunc
 	Inherits System.Windows.Forms.Form
-	Private Sub Chk_AttrCal_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Chk_AttrCal_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Chk_AttrCal.CheckStateChanged
 		
 		On Error GoTo L0
 		
@@ -28,7 +28,7 @@ L0:
 	End Sub
 	
 	
-	Private Sub Cmb_Tag_DropDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Cmb_Tag_DropDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cmb_Tag.DropDown
 		
 		On Error GoTo L0
 		
@@ -67,7 +67,7 @@ L0:
 		Err.Clear()
 	End Sub
 	
-	Private Sub Cmb_Value_DropDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Cmb_Value_DropDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cmb_Value.DropDown
 		
 		On Error GoTo L0
 		

@@ -10,6 +10,7 @@ Friend Class XlsHolder
     Private WithEvents Btn_Options As CommandBarButton
     Private WithEvents Btn_Font As CommandBarButton
     Private WithEvents Btn_WidthAndHeight As CommandBarButton
+    Private WithEvents Btn_InsertFunc As CommandBarButton
 
     Public Sub New()
         XlsApp = CreateObject("Excel.Application")
@@ -19,6 +20,7 @@ Friend Class XlsHolder
         Btn_Options = AddButton(Bar, "Options")
         Btn_Font = AddButton(Bar, "Font")
         Btn_WidthAndHeight = AddButton(Bar, "Width And Height")
+        Btn_InsertFunc = AddButton(Bar, "Insert Function")
         Bar.Visible = True
         XlsApp.Visible = True
     End Sub
@@ -48,4 +50,24 @@ Friend Class XlsHolder
     Private Sub Btn_WidthAndHeight_Click(ByVal Ctrl As CommandBarButton, ByRef CancelDefault As Boolean) Handles Btn_WidthAndHeight.Click
         Call New Frm_WidthAndHeight().ShowDialog()
     End Sub
+
+    ''' <summary>Fills the layer and block lists from the CAD before the dialog opens.</summary>
+    Private Sub Btn_InsertFunc_Click(ByVal Ctrl As CommandBarButton, ByRef CancelDefault As Boolean) Handles Btn_InsertFunc.Click
+        LayerArray = ListFromCad(&H4C6)
+        Dim Blocks() As String = ListFromCad(&H4C7)
+        ReDim BlkTagArray(UBound(Blocks))
+        For i As Integer = 1 To UBound(Blocks)
+            ' The block's name, then its tags: the tags stand from index 1, as the callers read them.
+            BlkTagArray(i).TagArray = Split(Blocks(i), vbTab)
+            BlkTagArray(i).BlockName = BlkTagArray(i).TagArray(0)
+        Next
+        Call New Frm_InsertFunc().ShowDialog()
+    End Sub
+
+    ''' <summary>The CAD's list reply to a message, from index 1.</summary>
+    Private Function ListFromCad(ByVal Msg As Integer) As String()
+        Dim Items As New List(Of String) From {""}
+        If QueryResult(Msg, False) Then Items.AddRange(m_Frm_Msg.List_Result.Items.Cast(Of Object)().Select(Function(Item) CStr(Item)).Where(Function(Item) Item <> ""))
+        Return Items.ToArray()
+    End Function
 End Class

@@ -113,7 +113,7 @@ End Module
 Module Events
     ''' <summary>Raises a control's event as a person's click, key or focus change would (OnClick, OnLeave...).</summary>
     Public Sub Raise(ByVal Target As Control, ByVal EventName As String, Optional ByVal Args As EventArgs = Nothing)
-        GetType(Control).GetMethod("On" & EventName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {If(Args, EventArgs.Empty)})
+        Target.GetType().GetMethod("On" & EventName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {If(Args, EventArgs.Empty)})
     End Sub
 
     ''' <summary>Types a command into the CAD window's command line.</summary>

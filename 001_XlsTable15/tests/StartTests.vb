@@ -3,7 +3,7 @@ Public Class StartTests
     Public Sub StartShowsExcelAndRegistersWithTheCad()
         RunProgram(Sub()
                        Assert.True(oXL.XlsApp.Visible)
-                       Assert.Equal({"Setup", "Options", "Font", "Width And Height"}, Enumerable.Range(1, 4).Select(Function(i) oXL.XlsApp.CommandBars("XlsTable15").Controls(i).Caption))
+                       Assert.Equal({"Setup", "Options", "Font", "Width And Height", "Insert Function"}, Enumerable.Range(1, 5).Select(Function(i) oXL.XlsApp.CommandBars("XlsTable15").Controls(i).Caption))
                        Assert.True(m_Frm_Msg.Visible)
                        Assert.Contains("XlsTable15 registered.", CadLog)
                    End Sub)

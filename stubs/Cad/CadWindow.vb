@@ -117,6 +117,8 @@ Public Class CadWindow
         If Open < 1 Or Not Formula.EndsWith(")") Then Return Nothing
         Dim Args() As String = Formula.Substring(Open + 1, Formula.Length - Open - 2).Split(","c).Select(Function(a) a.Trim()).ToArray()
         Dim Value As Double
+        ' The program names the polyline entity in full.
+        Dim Kind As String = If(String.Equals(Args(0), "Polyline", StringComparison.OrdinalIgnoreCase), "PLINE", Args(0))
         Try
             Select Case UCase(Formula.Substring(0, Open))
                 Case "BLOCKCOUNT"
@@ -124,9 +126,9 @@ Public Class CadWindow
                 Case "ATTCOUNT"
                     Value = Inserts(Args(0), Args(1)).Count(Function(i) Attribute(i, Args(2)) = Args(3))
                 Case "AREA"
-                    Value = OnLayer(Args(0), Args(1)).Sum(Function(f) Area(f)) * Number(Args(2))
+                    Value = OnLayer(Kind, Args(1)).Sum(Function(f) Area(f)) * Number(Args(2))
                 Case "LENGTH"
-                    Value = OnLayer(Args(0), Args(1)).Sum(Function(f) Length(f)) * Number(Args(2))
+                    Value = OnLayer(Kind, Args(1)).Sum(Function(f) Length(f)) * Number(Args(2))
                 Case Else
                     Return Nothing
             End Select
