@@ -18,7 +18,11 @@ Public Class TransferTests
         RunProgram(Sub()
                        FillTable()
                        Sheet.Range("B2:D3").Select()
+                       Dim Progress As String = Nothing
+                       AddHandler System.Windows.Forms.Application.OpenForms.OfType(Of CadWindow)().Single().Controls("Txt_Log").TextChanged,
+                           Sub() If Progress Is Nothing Then Progress = System.Windows.Forms.Application.OpenForms.OfType(Of Frm_Prog)().Select(Function(p) p.Lbl_RC.Text & " " & p.Lbl_Percent.Text).FirstOrDefault()
                        CadCommand("XLSIN")
+                       Assert.Equal("2  X 3 100%", Progress)
                        Assert.Equal(XlHAlign.xlHAlignRight, CType(Sheet.Range("C2").HorizontalAlignment, XlHAlign))
                        Assert.Equal(XlHAlign.xlHAlignRight, CType(Sheet.Range("D2").HorizontalAlignment, XlHAlign))
                        Assert.Equal(XlHAlign.xlHAlignGeneral, CType(Sheet.Range("B2").HorizontalAlignment, XlHAlign))
