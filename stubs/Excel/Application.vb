@@ -7,7 +7,6 @@ Imports Microsoft.Office.Core
 Namespace Microsoft.Office.Interop.Excel
     Public Enum XlHAlign
         xlHAlignGeneral = 1
-        xlHAlignLeft = -4131
         xlHAlignCenter = -4108
         xlHAlignRight = -4152
     End Enum
@@ -105,12 +104,6 @@ Namespace Microsoft.Office.Interop.Excel
             Me.App = App
         End Sub
 
-        Public ReadOnly Property Count As Integer
-            Get
-                Return Books.Count
-            End Get
-        End Property
-
         Public Function Add() As Workbook
             Active = New Workbook(App)
             Books.Add(Active)
@@ -132,9 +125,6 @@ Namespace Microsoft.Office.Interop.Excel
         Public Value As Object
         Public FontName As String = "Calibri"
         Public FontSize As Double = 11
-        Public Bold As Boolean
-        Public Italic As Boolean
-        Public FontColor As Integer
         Public HAlign As Integer = XlHAlign.xlHAlignGeneral
         Public Comment As Comment
         Public ReadOnly Borders As New Dictionary(Of Integer, Integer())

@@ -59,7 +59,7 @@ Namespace Microsoft.Office.Interop.Excel
                     Syncing = True
                     GridCell.Value = Sheet.Cells(r, c).Text
                     Syncing = False
-                    GridCell.Style.Font = New System.Drawing.Font(SystemFonts.DefaultFont.FontFamily, CSng(Data.FontSize) * 0.75F, If(Data.Bold, FontStyle.Bold, FontStyle.Regular))
+                    GridCell.Style.Font = New System.Drawing.Font(SystemFonts.DefaultFont.FontFamily, CSng(Data.FontSize) * 0.75F)
                     GridCell.Style.Alignment = If(Data.HAlign = XlHAlign.xlHAlignRight, DataGridViewContentAlignment.MiddleRight, If(Data.HAlign = XlHAlign.xlHAlignCenter, DataGridViewContentAlignment.MiddleCenter, DataGridViewContentAlignment.MiddleLeft))
                     If Data.Pattern <> XlPattern.xlPatternNone Then GridCell.Style.BackColor = ColorTranslator.FromOle(Data.FillColor)
                 Next

@@ -208,33 +208,6 @@ Namespace Microsoft.Office.Interop.Excel
                 Owner.Apply(Sub(d) d.FontSize = CDbl(Value))
             End Set
         End Property
-
-        Public Property Bold As Object
-            Get
-                Return First.Bold
-            End Get
-            Set(ByVal Value As Object)
-                Owner.Apply(Sub(d) d.Bold = CBool(Value))
-            End Set
-        End Property
-
-        Public Property Italic As Object
-            Get
-                Return First.Italic
-            End Get
-            Set(ByVal Value As Object)
-                Owner.Apply(Sub(d) d.Italic = CBool(Value))
-            End Set
-        End Property
-
-        Public Property Color As Object
-            Get
-                Return First.FontColor
-            End Get
-            Set(ByVal Value As Object)
-                Owner.Apply(Sub(d) d.FontColor = CInt(Value))
-            End Set
-        End Property
     End Class
 
     Public Class Comment
@@ -338,7 +311,6 @@ Namespace Microsoft.Office.Interop.Excel
     End Class
 
     Public Class Shape
-        Public Property Name As String
         Public Property Type As Microsoft.Office.Core.MsoShapeType
         Public Property Left As Single
         Public Property Top As Single
@@ -362,22 +334,22 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        Private Function Add(ByVal Type As Microsoft.Office.Core.MsoShapeType, ByVal Kind As String, ByVal Left As Single, ByVal Top As Single, ByVal Width As Single, ByVal Height As Single) As Shape
-            Dim Result As New Shape With {.Type = Type, .Name = Kind & " " & (Items.Count + 1), .Left = Left, .Top = Top, .Width = Width, .Height = Height}
+        Private Function Add(ByVal Type As Microsoft.Office.Core.MsoShapeType, ByVal Left As Single, ByVal Top As Single, ByVal Width As Single, ByVal Height As Single) As Shape
+            Dim Result As New Shape With {.Type = Type, .Left = Left, .Top = Top, .Width = Width, .Height = Height}
             Items.Add(Result)
             Return Result
         End Function
 
         Public Function AddPicture(ByVal Filename As String, ByVal LinkToFile As Object, ByVal SaveWithDocument As Object, ByVal Left As Single, ByVal Top As Single, ByVal Width As Single, ByVal Height As Single) As Shape
-            Return Add(Microsoft.Office.Core.MsoShapeType.msoPicture, "Picture", Left, Top, Width, Height)
+            Return Add(Microsoft.Office.Core.MsoShapeType.msoPicture, Left, Top, Width, Height)
         End Function
 
         Public Function AddChart(Optional ByVal XlChartType As Object = Nothing, Optional ByVal Left As Single = 0, Optional ByVal Top As Single = 0, Optional ByVal Width As Single = 360, Optional ByVal Height As Single = 216) As Shape
-            Return Add(Microsoft.Office.Core.MsoShapeType.msoChart, "Chart", Left, Top, Width, Height)
+            Return Add(Microsoft.Office.Core.MsoShapeType.msoChart, Left, Top, Width, Height)
         End Function
 
         Public Function AddShape(ByVal Type As Integer, ByVal Left As Single, ByVal Top As Single, ByVal Width As Single, ByVal Height As Single) As Shape
-            Return Add(Microsoft.Office.Core.MsoShapeType.msoAutoShape, "AutoShape", Left, Top, Width, Height)
+            Return Add(Microsoft.Office.Core.MsoShapeType.msoAutoShape, Left, Top, Width, Height)
         End Function
     End Class
 End Namespace
