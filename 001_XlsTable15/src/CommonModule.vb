@@ -86,8 +86,9 @@ Module CommonModule
         Return ERROR_SUCCESS
     End Function
 
+    ''' <summary>Stores lpData; Nothing, as Win32's null string, stores an empty value.</summary>
     Public Function RegSetValueEx(ByVal hKey As Integer, ByVal lpValueName As String, ByVal Reserved As Integer, ByVal dwType As Integer, ByVal lpData As String, ByVal cbData As Integer) As Integer
-        OpenKeys(hKey).SetValue(lpValueName, lpData)
+        OpenKeys(hKey).SetValue(lpValueName, If(lpData, ""))
         Return ERROR_SUCCESS
     End Function
 
@@ -230,7 +231,10 @@ Module CommonModule
             Next
             Prog.ProgressBar.Value = r
             Prog.Lbl_Percent.Text = r * 100 \ RowCount & "%"
-            Prog.Refresh()
+            ' Under Mono a form's Refresh paints the form and the bar, not the labels.
+            For Each Part As System.Windows.Forms.Control In Prog.Controls
+                Part.Refresh()
+            Next
         Next
         For Each Shape As Shape In Enumerable.Range(1, Table.Worksheet.Shapes.Count).Select(Function(i) Table.Worksheet.Shapes(i))
             If (Shape.Type = Microsoft.Office.Core.MsoShapeType.msoPicture And bHasPicture) Or (Shape.Type = Microsoft.Office.Core.MsoShapeType.msoChart And bHasChart) Or (Shape.Type = Microsoft.Office.Core.MsoShapeType.msoAutoShape And bHasAutoShape) Then

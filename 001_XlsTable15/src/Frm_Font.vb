@@ -139,9 +139,9 @@ ErrHandler:
 		If eventSender.Checked Then
 			FontSizeOpt = 1
 			Cmb_ExcelFontSize.Enabled = False
-            Cmb_ExcelFontSize.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Cmb_ExcelFontSize.BackColor = System.Drawing.SystemColors.Control
 			Txt_AcadFontSize.Enabled = True
-            Txt_AcadFontSize.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            Txt_AcadFontSize.BackColor = System.Drawing.SystemColors.Window
         End If
 	End Sub
 	
@@ -155,9 +155,9 @@ ErrHandler:
 		If eventSender.Checked Then
 			FontSizeOpt = 0
 			Cmb_ExcelFontSize.Enabled = True
-            Cmb_ExcelFontSize.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            Cmb_ExcelFontSize.BackColor = System.Drawing.SystemColors.Window
 			Txt_AcadFontSize.Enabled = False
-            Txt_AcadFontSize.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Txt_AcadFontSize.BackColor = System.Drawing.SystemColors.Control
         End If
 	End Sub
 	

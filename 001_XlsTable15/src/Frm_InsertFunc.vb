@@ -10,16 +10,16 @@ Friend Class Frm_InsertFunc
 		
 		If Chk_AttrCal.CheckState = System.Windows.Forms.CheckState.Checked Then
 			Cmb_Tag.Enabled = True
-			' &H80000005 is the system window colour and &H8000000F is the control face colour, so
+			' The system window colour, else the control face colour, so
 			' enabled fields look editable and disabled ones look greyed.
-			Cmb_Tag.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+			Cmb_Tag.BackColor = System.Drawing.SystemColors.Window
 			Cmb_Value.Enabled = True
-			Cmb_Value.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+			Cmb_Value.BackColor = System.Drawing.SystemColors.Window
 		Else
 			Cmb_Tag.Enabled = False
-			Cmb_Tag.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+			Cmb_Tag.BackColor = System.Drawing.SystemColors.Control
 			Cmb_Value.Enabled = False
-			Cmb_Value.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+			Cmb_Value.BackColor = System.Drawing.SystemColors.Control
 		End If
 		
 		Exit Sub
@@ -165,9 +165,9 @@ L0:
 		
 		Chk_AttrCal.CheckState = System.Windows.Forms.CheckState.Unchecked
 		Cmb_Tag.Enabled = False
-		Cmb_Tag.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+		Cmb_Tag.BackColor = System.Drawing.SystemColors.Control
 		Cmb_Value.Enabled = False
-		Cmb_Value.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+		Cmb_Value.BackColor = System.Drawing.SystemColors.Control
 		' Setting this option runs Opt_Block_CheckedChanged, which sets up the initial enabled
 		' state of the block controls.
 		Opt_Block.Checked = True
@@ -208,26 +208,26 @@ L0:
 			
 			If Opt_Area.Checked Then
 				Cmb_Block.Enabled = False
-				Cmb_Block.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Cmb_Block.BackColor = System.Drawing.SystemColors.Control
 				Cmb_Func.Enabled = False
-				Cmb_Func.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Cmb_Func.BackColor = System.Drawing.SystemColors.Control
 				Chk_AttrCal.Enabled = False
 				Cmb_Tag.Enabled = False
-				Cmb_Tag.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Cmb_Tag.BackColor = System.Drawing.SystemColors.Control
 				Cmb_Value.Enabled = False
-				Cmb_Value.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Cmb_Value.BackColor = System.Drawing.SystemColors.Control
 				Cmb_AEntity.Enabled = True
-				Cmb_AEntity.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+				Cmb_AEntity.BackColor = System.Drawing.SystemColors.Window
 				Cmb_ALayer.Enabled = True
-				Cmb_ALayer.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+				Cmb_ALayer.BackColor = System.Drawing.SystemColors.Window
 				Cmb_LEntity.Enabled = False
-				Cmb_LEntity.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Cmb_LEntity.BackColor = System.Drawing.SystemColors.Control
 				Cmb_LLayer.Enabled = False
-				Cmb_LLayer.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Cmb_LLayer.BackColor = System.Drawing.SystemColors.Control
 				Txt_AFactor.Enabled = True
-				Txt_AFactor.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+				Txt_AFactor.BackColor = System.Drawing.SystemColors.Window
 				Txt_LFactor.Enabled = False
-				Txt_LFactor.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Txt_LFactor.BackColor = System.Drawing.SystemColors.Control
 			End If
 		End If
 		
@@ -239,33 +239,33 @@ L0:
 			
 			If Opt_Block.Checked Then
 				Cmb_Block.Enabled = True
-				Cmb_Block.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+				Cmb_Block.BackColor = System.Drawing.SystemColors.Window
 				Cmb_Func.Enabled = True
-				Cmb_Func.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+				Cmb_Func.BackColor = System.Drawing.SystemColors.Window
 				Chk_AttrCal.Enabled = True
 				If Chk_AttrCal.CheckState = System.Windows.Forms.CheckState.Checked Then
 					Cmb_Tag.Enabled = True
-					Cmb_Tag.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+					Cmb_Tag.BackColor = System.Drawing.SystemColors.Window
 					Cmb_Value.Enabled = True
-					Cmb_Value.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+					Cmb_Value.BackColor = System.Drawing.SystemColors.Window
 				Else
 					Cmb_Tag.Enabled = False
-					Cmb_Tag.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+					Cmb_Tag.BackColor = System.Drawing.SystemColors.Control
 					Cmb_Value.Enabled = False
-					Cmb_Value.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+					Cmb_Value.BackColor = System.Drawing.SystemColors.Control
 				End If
 				Cmb_AEntity.Enabled = False
-				Cmb_AEntity.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Cmb_AEntity.BackColor = System.Drawing.SystemColors.Control
 				Cmb_ALayer.Enabled = False
-				Cmb_ALayer.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Cmb_ALayer.BackColor = System.Drawing.SystemColors.Control
 				Cmb_LEntity.Enabled = False
-				Cmb_LEntity.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Cmb_LEntity.BackColor = System.Drawing.SystemColors.Control
 				Cmb_LLayer.Enabled = False
-				Cmb_LLayer.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Cmb_LLayer.BackColor = System.Drawing.SystemColors.Control
 				Txt_AFactor.Enabled = False
-				Txt_AFactor.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Txt_AFactor.BackColor = System.Drawing.SystemColors.Control
 				Txt_LFactor.Enabled = False
-				Txt_LFactor.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Txt_LFactor.BackColor = System.Drawing.SystemColors.Control
 			End If
 		End If
 		
@@ -277,26 +277,26 @@ L0:
 			
 			If Opt_Length.Checked Then
 				Cmb_Block.Enabled = False
-				Cmb_Block.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Cmb_Block.BackColor = System.Drawing.SystemColors.Control
 				Cmb_Func.Enabled = False
-				Cmb_Func.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Cmb_Func.BackColor = System.Drawing.SystemColors.Control
 				Chk_AttrCal.Enabled = False
 				Cmb_Tag.Enabled = False
-				Cmb_Tag.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Cmb_Tag.BackColor = System.Drawing.SystemColors.Control
 				Cmb_Value.Enabled = False
-				Cmb_Value.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Cmb_Value.BackColor = System.Drawing.SystemColors.Control
 				Cmb_AEntity.Enabled = False
-				Cmb_AEntity.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Cmb_AEntity.BackColor = System.Drawing.SystemColors.Control
 				Cmb_ALayer.Enabled = False
-				Cmb_ALayer.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Cmb_ALayer.BackColor = System.Drawing.SystemColors.Control
 				Cmb_LEntity.Enabled = True
-				Cmb_LEntity.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+				Cmb_LEntity.BackColor = System.Drawing.SystemColors.Window
 				Cmb_LLayer.Enabled = True
-				Cmb_LLayer.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+				Cmb_LLayer.BackColor = System.Drawing.SystemColors.Window
 				Txt_AFactor.Enabled = False
-				Txt_AFactor.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Txt_AFactor.BackColor = System.Drawing.SystemColors.Control
 				Txt_LFactor.Enabled = True
-				Txt_LFactor.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+				Txt_LFactor.BackColor = System.Drawing.SystemColors.Window
 			End If
 		End If
 		
@@ -437,9 +437,9 @@ L0:
 				' The tag and value fields are enabled here directly rather than through the check
 				' box.
 				Cmb_Tag.Enabled = True
-				Cmb_Tag.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+				Cmb_Tag.BackColor = System.Drawing.SystemColors.Window
 				Cmb_Value.Enabled = True
-				Cmb_Value.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+				Cmb_Value.BackColor = System.Drawing.SystemColors.Window
 				Cmb_Block.Text = Expression
 				Cmb_Func.Text = Func
 				Cmb_Tag.Items.Clear()

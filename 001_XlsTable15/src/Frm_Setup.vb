@@ -592,9 +592,9 @@ LocErr:
         If (eventSender.Checked) Then
 
             Txt_LineClrIndex.Enabled = True
-            ' &H80000005 is the system Window colour and &H8000000F the button-face colour. The
+            ' The system Window colour, else the button-face (Control) colour: the
             ' index box looks editable only under the CAD colour option.
-            Txt_LineClrIndex.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            Txt_LineClrIndex.BackColor = System.Drawing.SystemColors.Window
             Cmd_LineClr.Enabled = True
             LineColorOpt = 2
 
@@ -608,7 +608,7 @@ LocErr:
         If (eventSender.Checked) Then
 
             Txt_LineClrIndex.Enabled = False
-            Txt_LineClrIndex.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Txt_LineClrIndex.BackColor = System.Drawing.SystemColors.Control
             Cmd_LineClr.Enabled = False
             LineColorOpt = 1
 
@@ -621,7 +621,7 @@ LocErr:
         If (eventSender.Checked) Then
 
             Txt_LineClrIndex.Enabled = False
-            Txt_LineClrIndex.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Txt_LineClrIndex.BackColor = System.Drawing.SystemColors.Control
             Cmd_LineClr.Enabled = False
             LineColorOpt = 0
 
@@ -634,7 +634,7 @@ LocErr:
         If (eventSender.Checked) Then
 
             Txt_TxtClrIndex.Enabled = True
-            Txt_TxtClrIndex.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            Txt_TxtClrIndex.BackColor = System.Drawing.SystemColors.Window
             Cmd_TxtClr.Enabled = True
             TextColorOpt = 2
 
@@ -647,7 +647,7 @@ LocErr:
         If (eventSender.Checked) Then
 
             Txt_TxtClrIndex.Enabled = False
-            Txt_TxtClrIndex.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Txt_TxtClrIndex.BackColor = System.Drawing.SystemColors.Control
             Cmd_TxtClr.Enabled = False
             TextColorOpt = 1
 
@@ -660,7 +660,7 @@ LocErr:
         If (eventSender.Checked) Then
 
             Txt_TxtClrIndex.Enabled = False
-            Txt_TxtClrIndex.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Txt_TxtClrIndex.BackColor = System.Drawing.SystemColors.Control
             Cmd_TxtClr.Enabled = False
             TextColorOpt = 0
 

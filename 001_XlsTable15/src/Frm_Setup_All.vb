@@ -12,8 +12,8 @@ Partial Friend Class Frm_Setup_All
 	Private LineColorOpt As Short
 	
 	''' <summary>
-	''' Turns a stored index 1–7 into its colour name for display. Any other number leaves ColorTxt
-	''' as it was passed in. Non-numeric input jumps to L0 and returns "".
+	''' Turns a stored index 1–7 into its colour name for display. Any other number gives the stored
+	''' index itself. Non-numeric input jumps to L0 and returns "".
 	''' </summary>
 	Public Function SetColor(ByRef ColorTxt As String, ByRef lpData As String) As Object
 		On Error GoTo L0
@@ -33,6 +33,8 @@ Partial Friend Class Frm_Setup_All
 				ColorTxt = "magenta"
 			Case 7
 				ColorTxt = "white"
+			Case Else
+				ColorTxt = Trim(lpData)
 		End Select
 		
 		Return ColorTxt
@@ -122,12 +124,12 @@ L0:
 		If LineIndex <> "" Then
 			If Not IsNumeric(Txt_LineClrIndex.Text) Then
 				Txt_LineClrIndex.Text = ""
-				MsgBox("The color index of text is invalid.", MsgBoxStyle.Critical, "AutoXlsTable")
+				MsgBox("The color index of line is invalid.", MsgBoxStyle.Critical, "AutoXlsTable")
 				Exit Sub
 			End If
 			If CShort(Txt_LineClrIndex.Text) <= 0 Or CShort(Txt_LineClrIndex.Text) > 256 Then
 				Txt_LineClrIndex.Text = ""
-				MsgBox("The color index of text is invalid.", MsgBoxStyle.Critical, "AutoXlsTable")
+				MsgBox("The color index of line is invalid.", MsgBoxStyle.Critical, "AutoXlsTable")
 				Exit Sub
 			End If
 		End If
@@ -352,13 +354,13 @@ Cmd_TxtClrEror:
 	
 	''' <summary>
 	''' LineColorOpt is 0 for By Layer, 1 for By Excel Color and 2 for By CAD Color. Only option 2
-	''' enables the index box and colour button. &amp;H8000000F and &amp;H80000005 are the OLE
-	''' encodings of the system Control and Window colours.
+	''' enables the index box and colour button, in the system Window colour; else the box takes
+	''' the system Control colour.
 	''' </summary>
 	Private Sub Opt_LineClrByLayer_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Opt_LineClrByLayer.CheckedChanged
 		If eventSender.Checked Then
 			Txt_LineClrIndex.Enabled = False
-			Txt_LineClrIndex.BackColor = System.Drawing.ColorTranslator.FromOle((&H8000000F))
+			Txt_LineClrIndex.BackColor = System.Drawing.SystemColors.Control
 			Cmd_LineClr.Enabled = False
 			LineColorOpt = 0
 		End If
@@ -367,7 +369,7 @@ Cmd_TxtClrEror:
 	Private Sub Opt_LineClrByExcel_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Opt_LineClrByExcel.CheckedChanged
 		If eventSender.Checked Then
 			Txt_LineClrIndex.Enabled = False
-			Txt_LineClrIndex.BackColor = System.Drawing.ColorTranslator.FromOle((&H8000000F))
+			Txt_LineClrIndex.BackColor = System.Drawing.SystemColors.Control
 			Cmd_LineClr.Enabled = False
 			LineColorOpt = 1
 		End If
@@ -376,7 +378,7 @@ Cmd_TxtClrEror:
 	Private Sub Opt_LineClrByAcad_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Opt_LineClrByAcad.CheckedChanged
 		If eventSender.Checked Then
 			Txt_LineClrIndex.Enabled = True
-			Txt_LineClrIndex.BackColor = System.Drawing.ColorTranslator.FromOle((&H80000005))
+			Txt_LineClrIndex.BackColor = System.Drawing.SystemColors.Window
 			Cmd_LineClr.Enabled = True
 			LineColorOpt = 2
 		End If
@@ -384,7 +386,7 @@ Cmd_TxtClrEror:
 	
 	Private Sub Opt_LineClrByLineWeight_Click()
 		Txt_LineClrIndex.Enabled = True
-		Txt_LineClrIndex.BackColor = System.Drawing.ColorTranslator.FromOle((&H8000000F))
+		Txt_LineClrIndex.BackColor = System.Drawing.SystemColors.Control
 		Cmd_LineClr.Enabled = False
 		LineColorOpt = 3
 	End Sub
@@ -396,7 +398,7 @@ Cmd_TxtClrEror:
 	Private Sub Opt_TxtClrByLayer_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Opt_TxtClrByLayer.CheckedChanged
 		If eventSender.Checked Then
 			Txt_TxtClrIndex.Enabled = False
-			Txt_TxtClrIndex.BackColor = System.Drawing.ColorTranslator.FromOle((&H8000000F))
+			Txt_TxtClrIndex.BackColor = System.Drawing.SystemColors.Control
 			Cmd_TxtClr.Enabled = False
 			TextColorOpt = 0
 		End If
@@ -405,7 +407,7 @@ Cmd_TxtClrEror:
 	Private Sub Opt_TxtClrByExcel_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Opt_TxtClrByExcel.CheckedChanged
 		If eventSender.Checked Then
 			Txt_TxtClrIndex.Enabled = False
-			Txt_TxtClrIndex.BackColor = System.Drawing.ColorTranslator.FromOle((&H8000000F))
+			Txt_TxtClrIndex.BackColor = System.Drawing.SystemColors.Control
 			Cmd_TxtClr.Enabled = False
 			TextColorOpt = 1
 		End If
@@ -414,7 +416,7 @@ Cmd_TxtClrEror:
 	Private Sub Opt_TxtClrByAcad_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Opt_TxtClrByAcad.CheckedChanged
 		If eventSender.Checked Then
 			Txt_TxtClrIndex.Enabled = True
-			Txt_TxtClrIndex.BackColor = System.Drawing.ColorTranslator.FromOle((&H80000005))
+			Txt_TxtClrIndex.BackColor = System.Drawing.SystemColors.Window
 			Cmd_TxtClr.Enabled = True
 			TextColorOpt = 2
 		End If
@@ -422,7 +424,7 @@ Cmd_TxtClrEror:
 	
 	Private Sub Opt_TxtClrByFontStyle_Click()
 		Txt_TxtClrIndex.Enabled = False
-		Txt_TxtClrIndex.BackColor = System.Drawing.ColorTranslator.FromOle((&H8000000F))
+		Txt_TxtClrIndex.BackColor = System.Drawing.SystemColors.Control
 		Cmd_TxtClr.Enabled = False
 		TextColorOpt = 3
 	End Sub

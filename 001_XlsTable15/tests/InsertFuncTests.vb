@@ -31,7 +31,7 @@ Public Class InsertFuncTests
                                   f.Cmb_Func.SelectedItem = "Furniture"
                                   f.Cmd_Ok.PerformClick()
                               End Sub)
-                       Assert.Equal("3", Sheet.Range("A1").Value)
+                       Assert.Equal(Of Object)(3.0R, Sheet.Range("A1").Value)
                        Assert.Equal("BlockCount(Chair,Furniture)", Sheet.Range("A1").Comment.Text())
                        Assert.False(Sheet.Range("A1").Comment.Visible)
                        Sheet.Range("B1").Select()
@@ -49,7 +49,7 @@ Public Class InsertFuncTests
                                   f.Cmd_Ok.PerformClick()
                               End Sub)
                        Assert.Equal("AttCount(Chair,,COLOR,Red)", Sheet.Range("B1").Comment.Text())
-                       Assert.Equal("2", Sheet.Range("B1").Value)
+                       Assert.Equal(Of Object)(2.0R, Sheet.Range("B1").Value)
                    End Sub)
     End Sub
 
@@ -63,7 +63,7 @@ Public Class InsertFuncTests
                                   f.Txt_AFactor.Text = "2"
                                   f.Cmd_Ok.PerformClick()
                               End Sub)
-                       Assert.Equal("24", Sheet.Range("A1").Value)
+                       Assert.Equal(Of Object)(24.0R, Sheet.Range("A1").Value)
                        Sheet.Range("A2").Select()
                        Insert(Sub(f)
                                   f.Opt_Length.Checked = True
@@ -72,7 +72,7 @@ Public Class InsertFuncTests
                                   f.Cmd_Ok.PerformClick()
                               End Sub)
                        Assert.Equal("Length(Line,,0.5)", Sheet.Range("A2").Comment.Text())
-                       Assert.Equal("7.5", Sheet.Range("A2").Value)
+                       Assert.Equal(Of Object)(7.5R, Sheet.Range("A2").Value)
                    End Sub)
     End Sub
 
@@ -96,7 +96,7 @@ Public Class InsertFuncTests
                               End Sub)
                        Assert.Equal({"There has been a function.Do you want to replace it?", "There has been a function.Do you want to replace it?"}, Messages)
                        Assert.Equal("Area(Circle,Furniture,1)", Sheet.Range("A1").Comment.Text())
-                       Assert.Equal("3.141593", Sheet.Range("A1").Value)
+                       Assert.Equal(Of Object)(3.141593R, Sheet.Range("A1").Value)
                        Sheet.Range("A1").Comment.Text("AttCount(Chair,Furniture,MAKER,Acme)")
                        Insert(Sub(f)
                                   Assert.True(f.Opt_Block.Checked And f.Cmb_Tag.Enabled)

@@ -18,6 +18,8 @@ Public Class SetupTests
                                                        f.Txt_LayerLine.Text = "Walls"
                                                        f.Opt_TxtClrByAcad.Checked = True
                                                        f.Txt_TxtClrIndex.Text = "Cyan"
+                                                       f.Opt_LineClrByAcad.Checked = True
+                                                       f.Txt_LineClrIndex.Text = "24"
                                                        f.Tab_Func_Sel.SelectedIndex = 3
                                                        f.Cmd_Ok.PerformClick()
                                                    End Sub)
@@ -35,6 +37,7 @@ Public Class SetupTests
                                                        Assert.Equal("Walls", f.Txt_LayerLine.Text)
                                                        Assert.True(f.Opt_TxtClrByAcad.Checked And f.Cmd_TxtClr.Enabled)
                                                        Assert.Equal("cyan", f.Txt_TxtClrIndex.Text)
+                                                       Assert.Equal("24", f.Txt_LineClrIndex.Text)
                                                        Assert.Equal(3, f.Tab_Func_Sel.SelectedIndex)
                                                        f.Cmd_Cancel.PerformClick()
                                                    End Sub)
@@ -54,6 +57,8 @@ Public Class SetupTests
                                                                                End Sub)
                                                        f.Cmd_LineClr.PerformClick()
                                                        Assert.Equal("251", f.Txt_LineClrIndex.Text)
+                                                       f.Txt_LineClrIndex.Text = "0"
+                                                       f.Cmd_LineClr.PerformClick()
                                                        f.Opt_TxtClrByAcad.Checked = True
                                                        f.Txt_TxtClrIndex.Text = "300"
                                                        f.Cmd_TxtClr.PerformClick()
@@ -61,8 +66,25 @@ Public Class SetupTests
                                                        f.Cmd_Cancel.PerformClick()
                                                    End Sub)
                        ClickButton("Setup")
-                       Assert.Equal({"The color index of text is invalid."}, Messages)
+                       Assert.Equal({"The color index of line is invalid.", "The color index of text is invalid."}, Messages)
                        Assert.Empty(Application.OpenForms.OfType(Of Frm_Color)())
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OkAfterARefusedIndexSavesTheRest()
+        RunProgram(Sub()
+                       WhenShown(Of Frm_Setup_All)(Sub(f)
+                                                       f.Opt_TxtClrByAcad.Checked = True
+                                                       f.Txt_TxtClrIndex.Text = ""
+                                                       f.Txt_Scale_CAD.Text = "3"
+                                                       f.Cmd_Ok.PerformClick()
+                                                   End Sub)
+                       ClickButton("Setup")
+                       Assert.Equal({"The color index of text is invalid."}, Messages)
+                       Assert.Equal("", Saved("TextClrIndex"))
+                       Assert.Equal("3", Saved("BScaleCAD"))
+                       Assert.Empty(Application.OpenForms.OfType(Of Frm_Setup_All)().Where(Function(s) s.Visible))
                    End Sub)
     End Sub
 

@@ -40,7 +40,11 @@ Namespace Microsoft.Office.Interop.Excel
             For Each CommandBar As Microsoft.Office.Core.CommandBar In App.CommandBars.Bars
                 For Each Button As Microsoft.Office.Core.CommandBarButton In CommandBar.Controls.Buttons
                     Dim Target As Microsoft.Office.Core.CommandBarButton = Button
-                    Bar.Items.Add(Button.Caption, Nothing, Sub() Target.Execute())
+                    ' As in Excel, an edit in the grid ends before a button runs.
+                    Bar.Items.Add(Button.Caption, Nothing, Sub()
+                                                               Grid.EndEdit()
+                                                               Target.Execute()
+                                                           End Sub)
                 Next
             Next
             ShowSelection()
@@ -66,19 +70,10 @@ Namespace Microsoft.Office.Interop.Excel
             Next
         End Sub
 
-        ''' <summary>Typed text becomes a number, a date or text, as Excel reads it.</summary>
+        ''' <summary>Typed text becomes the cell's value, which reads it as Excel does.</summary>
         Private Sub Grid_CellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles Grid.CellValueChanged
             If Syncing Or e.RowIndex < 0 Or e.ColumnIndex < 0 Then Exit Sub
-            Dim Typed As String = CStr(If(Grid(e.ColumnIndex, e.RowIndex).Value, ""))
-            Dim Value As Object = Typed
-            If Typed = "" Then
-                Value = Nothing
-            ElseIf IsNumeric(Typed) Then
-                Value = CDbl(Typed)
-            ElseIf IsDate(Typed) Then
-                Value = CDate(Typed)
-            End If
-            Sheet.Cells(e.RowIndex + 1, e.ColumnIndex + 1).Value = Value
+            Sheet.Cells(e.RowIndex + 1, e.ColumnIndex + 1).Value = CStr(If(Grid(e.ColumnIndex, e.RowIndex).Value, ""))
         End Sub
 
         Private Sub Grid_SelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Grid.SelectionChanged

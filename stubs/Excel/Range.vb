@@ -68,11 +68,22 @@ Namespace Microsoft.Office.Interop.Excel
             Sheet.OnChanged(Me)
         End Sub
 
+        ''' <summary>A String is read as typed text is: a number or a date where it is one, "" empty.</summary>
         Public Property Value As Object
             Get
                 Return First.Value
             End Get
             Set(ByVal NewValue As Object)
+                If TypeOf NewValue Is String Then
+                    Dim Typed As String = CStr(NewValue)
+                    If Typed = "" Then
+                        NewValue = Nothing
+                    ElseIf IsNumeric(Typed) Then
+                        NewValue = CDbl(Typed)
+                    ElseIf IsDate(Typed) Then
+                        NewValue = CDate(Typed)
+                    End If
+                End If
                 Apply(Sub(d) d.Value = NewValue)
             End Set
         End Property
