@@ -217,16 +217,18 @@ Module CommonModule
                 End If
                 If bHasBorder Then
                     For Each Edge As XlBordersIndex In {XlBordersIndex.xlEdgeLeft, XlBordersIndex.xlEdgeTop, XlBordersIndex.xlEdgeRight, XlBordersIndex.xlEdgeBottom}
-                        If Cell.Borders(Edge).LineStyle <> XlLineStyle.xlLineStyleNone Then
-                            Data.AppendLine("BORDER " & Place & " " & Edge.ToString().Substring(6) & " " & Cell.Borders(Edge).Weight & " " & Cell.Borders(Edge).Color)
+                        Dim Line As Border = Cell.Borders(Edge)
+                        If Line.LineStyle <> XlLineStyle.xlLineStyleNone Then
+                            Data.AppendLine("BORDER " & Place & " " & Edge.ToString().Substring(6) & " " & Line.Weight & " " & Line.Color)
                         End If
                     Next
                 End If
-                If bHasShading And Cell.Interior.Pattern <> XlPattern.xlPatternNone Then
+                Dim Pattern As Integer = Cell.Interior.Pattern
+                If bHasShading And Pattern <> XlPattern.xlPatternNone Then
                     Data.AppendLine("FILL " & Place & " " & Cell.Interior.Color)
                 End If
-                If bHasPattern And Cell.Interior.Pattern <> XlPattern.xlPatternNone And Cell.Interior.Pattern <> XlPattern.xlPatternSolid Then
-                    Data.AppendLine("PATTERN " & Place & " " & Cell.Interior.Pattern)
+                If bHasPattern And Pattern <> XlPattern.xlPatternNone And Pattern <> XlPattern.xlPatternSolid Then
+                    Data.AppendLine("PATTERN " & Place & " " & Pattern)
                 End If
             Next
             Prog.ProgressBar.Value = r

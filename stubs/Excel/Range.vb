@@ -52,7 +52,8 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        Private ReadOnly Property First As CellData
+        ''' <summary>What the top left cell holds, as Excel reads a range's properties.</summary>
+        Friend ReadOnly Property First As CellData
             Get
                 Return Sheet.Cell(Row, Column, False)
             End Get
@@ -196,15 +197,9 @@ Namespace Microsoft.Office.Interop.Excel
             Me.Owner = Owner
         End Sub
 
-        Private ReadOnly Property First As CellData
-            Get
-                Return Owner.Sheet.Cell(Owner.Row, Owner.Column, False)
-            End Get
-        End Property
-
         Public Property Name As Object
             Get
-                Return First.FontName
+                Return Owner.First.FontName
             End Get
             Set(ByVal Value As Object)
                 Owner.Apply(Sub(d) d.FontName = CStr(Value))
@@ -213,7 +208,7 @@ Namespace Microsoft.Office.Interop.Excel
 
         Public Property Size As Object
             Get
-                Return First.FontSize
+                Return Owner.First.FontSize
             End Get
             Set(ByVal Value As Object)
                 Owner.Apply(Sub(d) d.FontSize = CDbl(Value))
@@ -253,7 +248,7 @@ Namespace Microsoft.Office.Interop.Excel
 
         Private Function Part(ByVal i As Integer, ByVal DefaultValue As Integer) As Integer
             Dim Parts() As Integer = Nothing
-            If Owner.Sheet.Cell(Owner.Row, Owner.Column, False).Borders.TryGetValue(Index, Parts) Then Return Parts(i)
+            If Owner.First.Borders.TryGetValue(Index, Parts) Then Return Parts(i)
             Return DefaultValue
         End Function
 
@@ -301,7 +296,7 @@ Namespace Microsoft.Office.Interop.Excel
 
         Public Property Color As Object
             Get
-                Return Owner.Sheet.Cell(Owner.Row, Owner.Column, False).FillColor
+                Return Owner.First.FillColor
             End Get
             Set(ByVal Value As Object)
                 Owner.Apply(Sub(d)
@@ -313,7 +308,7 @@ Namespace Microsoft.Office.Interop.Excel
 
         Public Property Pattern As Object
             Get
-                Return Owner.Sheet.Cell(Owner.Row, Owner.Column, False).Pattern
+                Return Owner.First.Pattern
             End Get
             Set(ByVal Value As Object)
                 Owner.Apply(Sub(d) d.Pattern = CInt(Value))
