@@ -585,6 +585,7 @@ PROC_ERR:
     ''' Cancel. Empty text skips the preview but is still recorded.
     ''' </summary>
     Private Sub Frm_Color_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Activated
+        On Error Resume Next
         Dim nColorIndex As Short
         If Txt_ColorIndex.Text = "" Then
         Else
@@ -604,7 +605,8 @@ PROC_ERR:
                     nColorIndex = 6
                 Case "white"
                     nColorIndex = 7
-                ' Any other text is converted implicitly to Short, so it must be a whole number.
+                ' Any other text is converted implicitly to Short. Text that is not a whole number
+                ' in Short's range fails and is passed over, leaving nColorIndex at 0.
                 Case Else
                     nColorIndex = VB6.Format(Txt_ColorIndex.Text, "<")
             End Select

@@ -492,6 +492,8 @@ L0:
 
     Private Sub Cmb_Block_DrawItem(sender As Object, e As DrawItemEventArgs) Handles Cmb_Block.DrawItem
         e.DrawBackground()
+        ' An index of -1 is the box's own face with no item selected: there is no name to draw.
+        If e.Index < 0 Then Exit Sub
         e.Graphics.DrawString(Cmb_Block.Items(e.Index), e.Font, Brushes.Black, e.Bounds)
         ' The full block name is shown under the highlighted item, centred on it, because the
         ' combo is only 143 pixels wide.

@@ -63,6 +63,8 @@ err_:
 
     Private Sub Txt_List_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Txt_List.TextChanged
         On Error Resume Next
+        ' Clearing the box below raises TextChanged again; that empty text is not a reply.
+        If Txt_List.Text = "" Then Exit Sub
         List_Result.Items.Add(Txt_List.Text)
         Txt_List.Text = ""
     End Sub

@@ -127,7 +127,7 @@ L0:
 				MsgBox("The color index of line is invalid.", MsgBoxStyle.Critical, "AutoXlsTable")
 				Exit Sub
 			End If
-			If CShort(Txt_LineClrIndex.Text) <= 0 Or CShort(Txt_LineClrIndex.Text) > 256 Then
+			If CDbl(Txt_LineClrIndex.Text) <= 0 Or CDbl(Txt_LineClrIndex.Text) > 256 Then
 				Txt_LineClrIndex.Text = ""
 				MsgBox("The color index of line is invalid.", MsgBoxStyle.Critical, "AutoXlsTable")
 				Exit Sub
@@ -290,9 +290,9 @@ Cmd_LineClrEror:
 			RegResults = Trim(CStr(Chk_DisplayFontMap.CheckState))
 			Rtn = RegSetValueEx(KeyHand, "DisplayFontMap", 0, REG_SZ, RegResults, LenB(RegResults))
 			RegResults = Trim(CStr(ReverseExcel))
-			Rtn = RegSetValueEx(KeyHand, "ReverseExcel", 0, REG_SZ, RegResults, Len(RegResults))
+			Rtn = RegSetValueEx(KeyHand, "ReverseExcel", 0, REG_SZ, RegResults, LenB(RegResults))
 			RegResults = Trim(CStr(ReverseText))
-			Rtn = RegSetValueEx(KeyHand, "ReverseText", 0, REG_SZ, RegResults, Len(RegResults))
+			Rtn = RegSetValueEx(KeyHand, "ReverseText", 0, REG_SZ, RegResults, LenB(RegResults))
 			Rtn = RegCloseKey(KeyHand)
 		End If
 		' Closing raises FormClosed, which also makes the Excel window visible.
@@ -320,7 +320,7 @@ Cmd_OKEror:
 				MsgBox("The color index of text is invalid.", MsgBoxStyle.Critical, "AutoXlsTable")
 				Exit Sub
 			End If
-			If CShort(Txt_TxtClrIndex.Text) <= 0 Or CShort(Txt_TxtClrIndex.Text) > 256 Then
+			If CDbl(Txt_TxtClrIndex.Text) <= 0 Or CDbl(Txt_TxtClrIndex.Text) > 256 Then
 				Txt_TxtClrIndex.Text = ""
 				MsgBox("The color index of text is invalid.", MsgBoxStyle.Critical, "AutoXlsTable")
 				Exit Sub

@@ -137,8 +137,9 @@ EnterSelectError:
     Private Sub Txt_CADHeight_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Txt_CADHeight.TextChanged
         On Error GoTo ChangeError
         ' Height is the same number in both units, so the two height boxes copy each other's
-        ' value.
-        Txt_ExcelHeight.Text = Val(Txt_CADHeight.Text)
+        ' value. The copy is made only when the number differs, so that a box being typed in is
+        ' not rewritten while it holds a part such as "1.".
+        If Val(Txt_ExcelHeight.Text) <> Val(Txt_CADHeight.Text) Then Txt_ExcelHeight.Text = Val(Txt_CADHeight.Text)
 ChangeError:
     End Sub
 
@@ -177,7 +178,7 @@ EnterSelectError:
 
     Private Sub Txt_ExcelHeight_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Txt_ExcelHeight.TextChanged
         On Error Resume Next
-        Txt_CADHeight.Text = Val(Txt_ExcelHeight.Text)
+        If Val(Txt_CADHeight.Text) <> Val(Txt_ExcelHeight.Text) Then Txt_CADHeight.Text = Val(Txt_ExcelHeight.Text)
     End Sub
 
     Private Sub Txt_ExcelWidth_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Txt_ExcelWidth.Enter

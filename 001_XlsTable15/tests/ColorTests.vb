@@ -40,6 +40,10 @@ Public Class ColorTests
                                                                  Assert.Equal("Yellow", c.Txt_ColorIndex.Text)
                                                                  c.Cmd_OK.PerformClick()
                                                              End Sub))
+                       Assert.Equal("40000", Pick("40000", Sub(c)
+                                                               c.Cmd_Cancel.PerformClick()
+                                                               c.Cmd_OK.PerformClick()
+                                                           End Sub))
                    End Sub)
     End Sub
 

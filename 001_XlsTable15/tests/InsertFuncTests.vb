@@ -17,6 +17,7 @@ Public Class InsertFuncTests
                                   Assert.Equal({"Chair", "Desk"}, Items(f.Cmb_Block))
                                   Assert.Equal({"Circle", "Polyline"}, Items(f.Cmb_AEntity))
                                   Assert.Equal({"Line", "Circle", "Polyline"}, Items(f.Cmb_LEntity))
+                                  Assert.Equal(2, m_Frm_Msg.List_Result.Items.Count)
                                   f.Cmd_Cancel.PerformClick()
                               End Sub)
                        Assert.Null(Sheet.Range("A1").Comment)

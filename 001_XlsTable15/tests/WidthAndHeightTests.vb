@@ -8,6 +8,9 @@ Public Class WidthAndHeightTests
                                                             Assert.False(f.Txt_ExcelWidth.Enabled)
                                                             f.Txt_CADWidth.Text = "30"
                                                             Raise(f.Txt_CADWidth, "Leave")
+                                                            f.Txt_CADHeight.Text = "20.5"
+                                                            f.Txt_CADHeight.Text = "20."
+                                                            Assert.Equal("20.", f.Txt_CADHeight.Text)
                                                             f.Txt_CADHeight.Text = "20"
                                                             Assert.Equal("4.37", f.Txt_ExcelWidth.Text)
                                                             Assert.Equal("20", f.Txt_ExcelHeight.Text)
