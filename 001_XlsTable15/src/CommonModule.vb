@@ -122,7 +122,7 @@ Module CommonModule
             Return m_Frm_Msg.Txt_Result.Text <> ""
         End If
         SendMessage(mainHandle, Msg, CLng(m_Frm_Msg.Txt_Function.Handle), CLng(m_Frm_Msg.Txt_List.Handle))
-        Return m_Frm_Msg.List_Result.Items.Cast(Of Object)().Any(Function(Item) CStr(Item) <> "")
+        Return m_Frm_Msg.List_Result.Items.Count > 0
     End Function
 
     ''' <summary>The arguments of a formula Name(a,b,...) that has Count of them, or Nothing.</summary>

@@ -67,7 +67,7 @@ Friend Class XlsHolder
     ''' <summary>The CAD's list reply to a message, from index 1.</summary>
     Private Function ListFromCad(ByVal Msg As Integer) As String()
         Dim Items As New List(Of String) From {""}
-        If QueryResult(Msg, False) Then Items.AddRange(m_Frm_Msg.List_Result.Items.Cast(Of Object)().Select(Function(Item) CStr(Item)).Where(Function(Item) Item <> ""))
+        If QueryResult(Msg, False) Then Items.AddRange(m_Frm_Msg.List_Result.Items.Cast(Of Object)().Select(Function(Item) CStr(Item)))
         Return Items.ToArray()
     End Function
 End Class
