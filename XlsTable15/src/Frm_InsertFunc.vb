@@ -32,8 +32,8 @@ L0:
 		
 		On Error GoTo L0
 		
-		Dim Ctr1 As Object
-		Dim ThreadSign As Short
+		Dim BlockIndex As Object
+		Dim Index As Short
 		
 		Cmb_Tag.Items.Clear()
 		
@@ -42,25 +42,25 @@ L0:
 			Exit Sub
 		End If
 		
-		For Ctr1 = 1 To UBound(BlkTagArray)
-			If Trim(BlkTagArray(Ctr1).BlockName) = Trim(Cmb_Block.Text) Then
+		For BlockIndex = 1 To UBound(BlkTagArray)
+			If Trim(BlkTagArray(BlockIndex).BlockName) = Trim(Cmb_Block.Text) Then
 				Exit For
 			End If
-		Next Ctr1
+		Next BlockIndex
 		
-		' If the loop finds no match, Ctr1 ends one past the upper bound, which means the block is
+		' If the loop finds no match, BlockIndex ends one past the upper bound, which means the block is
 		' not in the list.
-		If Ctr1 > UBound(BlkTagArray) Then
+		If BlockIndex > UBound(BlkTagArray) Then
 			Exit Sub
 		End If
 		
-		If UBound(BlkTagArray(Ctr1).TagArray) < 1 Then
+		If UBound(BlkTagArray(BlockIndex).TagArray) < 1 Then
 			Exit Sub
 		End If
 		
-		For ThreadSign = 1 To UBound(BlkTagArray(Ctr1).TagArray)
-			Cmb_Tag.Items.Add((BlkTagArray(Ctr1).TagArray(ThreadSign)))
-		Next ThreadSign
+		For Index = 1 To UBound(BlkTagArray(BlockIndex).TagArray)
+			Cmb_Tag.Items.Add(BlkTagArray(BlockIndex).TagArray(Index))
+		Next Index
 		Exit Sub
 L0: 
 		MsgBox(Err.Description)
@@ -71,8 +71,8 @@ L0:
 		
 		On Error GoTo L0
 		
-		Dim ThreadSign As Short
-		Dim ValueArr As String
+		Dim Index As Short
+		Dim ValueText As String
 		
 		Cmb_Value.Items.Clear()
 		
@@ -83,13 +83,13 @@ L0:
 		m_Frm_Msg.Txt_Function.Text = Cmb_Block.Text & vbLf & Cmb_Tag.Text
 		' The block name and tag are sent as two lines separated by a line feed.
 		If QueryResult(1224, 0) Then
-			For ThreadSign = 0 To m_Frm_Msg.List_Result.Items.Count
-				ValueArr = Compatibility.VB6.GetItemString(m_Frm_Msg.List_Result, ThreadSign)
+			For Index = 0 To m_Frm_Msg.List_Result.Items.Count
+				ValueText = Compatibility.VB6.GetItemString(m_Frm_Msg.List_Result, Index)
 				' Empty result lines are skipped.
-				If ValueArr <> "" Then
-					Cmb_Value.Items.Add((ValueArr))
+				If ValueText <> "" Then
+					Cmb_Value.Items.Add(ValueText)
 				End If
-			Next ThreadSign
+			Next Index
 		End If
 		Exit Sub
 L0: 
@@ -105,7 +105,6 @@ L0:
 		On Error Resume Next
 		
 		Dim ActiveRange As Microsoft.Office.Interop.Excel.Range
-		Dim BoolValue As Boolean
 		Dim CalFormula As String
 		
 		If Opt_Block.Checked Then
@@ -146,22 +145,20 @@ L0:
 		m_Frm_Msg.Txt_Function.Text = CalFormula
 		' The formula goes to m_Frm_Msg through Txt_Function, and the result is read from
 		' Txt_Result only when QueryResult returns True.
-		BoolValue = QueryResult(1225, -1)
 		
-		If BoolValue Then
+		If QueryResult(1225, -1) Then
 			ActiveRange.Value = m_Frm_Msg.Txt_Result.Text
 		End If
 		
 		ActiveRange = Nothing
 		Me.Close()
 		oXL.XlsApp.Application.Visible = True
-		oXL.XlsApp.Application.Visible = True
 	End Sub
 	
 	Private Sub Frm_InsertFunc_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		On Error GoTo L0
 		
-		Dim ThreadSign As Short
+		Dim Index As Short
 		
 		Chk_AttrCal.CheckState = System.Windows.Forms.CheckState.Unchecked
 		Cmb_Tag.Enabled = False
@@ -173,23 +170,23 @@ L0:
 		Opt_Block.Checked = True
 		
 		' Index 0 of each array is skipped; an upper bound of 0 adds nothing.
-		For ThreadSign = 1 To UBound(LayerArray)
-			Cmb_Func.Items.Add((LayerArray(ThreadSign)))
-			Cmb_ALayer.Items.Add((LayerArray(ThreadSign)))
-			Cmb_LLayer.Items.Add((LayerArray(ThreadSign)))
-		Next ThreadSign
+		For Index = 1 To UBound(LayerArray)
+			Cmb_Func.Items.Add(LayerArray(Index))
+			Cmb_ALayer.Items.Add(LayerArray(Index))
+			Cmb_LLayer.Items.Add(LayerArray(Index))
+		Next Index
 		
-		For ThreadSign = 1 To UBound(BlkTagArray)
-			Cmb_Block.Items.Add((BlkTagArray(ThreadSign).BlockName))
-		Next ThreadSign
+		For Index = 1 To UBound(BlkTagArray)
+			Cmb_Block.Items.Add(BlkTagArray(Index).BlockName)
+		Next Index
 		
-		For ThreadSign = 1 To UBound(AreaEntsArray)
-			Cmb_AEntity.Items.Add((AreaEntsArray(ThreadSign)))
-		Next ThreadSign
+		For Index = 1 To UBound(AreaEntsArray)
+			Cmb_AEntity.Items.Add(AreaEntsArray(Index))
+		Next Index
 		
-		For ThreadSign = 1 To UBound(LengthEntsArray)
-			Cmb_LEntity.Items.Add((LengthEntsArray(ThreadSign)))
-		Next ThreadSign
+		For Index = 1 To UBound(LengthEntsArray)
+			Cmb_LEntity.Items.Add(LengthEntsArray(Index))
+		Next Index
 		
 		' The combo lists must be filled before this call, because setting Text on a DropDownList
 		' combo only selects an item that is already in the list.
@@ -418,7 +415,7 @@ L0:
 		
 		On Error GoTo L0
 		
-		Dim Expression, Func, ValueArr, FuncStr As String
+		Dim BlockOrEntity, LayerName, ValueOrFactor, TagName As String
 		Dim ActiveRange As Microsoft.Office.Interop.Excel.Range
 		Dim ExpressionStr As String
 		
@@ -433,42 +430,42 @@ L0:
 		
 		' The prefix test ignores case, so "attcount(" is also recognised.
 		If StrComp(Microsoft.VisualBasic.Left(ExpressionStr, Len("AttCount(")), "AttCount(", CompareMethod.Text) = 0 Then
-			If AttFormulaParse(ExpressionStr, Expression, Func, FuncStr, ValueArr) Then
+			If AttFormulaParse(ExpressionStr, BlockOrEntity, LayerName, TagName, ValueOrFactor) Then
 				' The tag and value fields are enabled here directly rather than through the check
 				' box.
 				Cmb_Tag.Enabled = True
 				Cmb_Tag.BackColor = System.Drawing.SystemColors.Window
 				Cmb_Value.Enabled = True
 				Cmb_Value.BackColor = System.Drawing.SystemColors.Window
-				Cmb_Block.Text = Expression
-				Cmb_Func.Text = Func
+				Cmb_Block.Text = BlockOrEntity
+				Cmb_Func.Text = LayerName
 				Cmb_Tag.Items.Clear()
 				' The stored tag is added as the only item so that it can be selected in the
 				' DropDownList combo without loading the full tag list.
-				Cmb_Tag.Items.Add((FuncStr))
-				Cmb_Tag.Text = FuncStr
-				Cmb_Value.Text = ValueArr
+				Cmb_Tag.Items.Add(TagName)
+				Cmb_Tag.Text = TagName
+				Cmb_Value.Text = ValueOrFactor
 				Chk_AttrCal.CheckState = System.Windows.Forms.CheckState.Checked
 			End If
 		ElseIf StrComp(Microsoft.VisualBasic.Left(ExpressionStr, Len("BlockCount(")), "BlockCount(", CompareMethod.Text) = 0 Then 
-			BlockFormulaParse(ExpressionStr, Expression, Func)
-			Cmb_Block.Text = Expression
-			Cmb_Func.Text = Func
+			BlockFormulaParse(ExpressionStr, BlockOrEntity, LayerName)
+			Cmb_Block.Text = BlockOrEntity
+			Cmb_Func.Text = LayerName
 		ElseIf StrComp(Microsoft.VisualBasic.Left(ExpressionStr, Len("Area(")), "Area(", CompareMethod.Text) = 0 Then 
-			If AreaFormulaParse(ExpressionStr, Expression, Func, ValueArr) Then
+			If AreaFormulaParse(ExpressionStr, BlockOrEntity, LayerName, ValueOrFactor) Then
 				' Checking the option runs Opt_Area_CheckedChanged, which disables the block
 				' controls and enables the area controls before the fields are filled.
 				Opt_Area.Checked = True
-				Cmb_AEntity.Text = Expression
-				Cmb_ALayer.Text = Func
-				Txt_AFactor.Text = ValueArr
+				Cmb_AEntity.Text = BlockOrEntity
+				Cmb_ALayer.Text = LayerName
+				Txt_AFactor.Text = ValueOrFactor
 			End If
 		ElseIf StrComp(Microsoft.VisualBasic.Left(ExpressionStr, Len("Length(")), "Length(", CompareMethod.Text) = 0 Then 
-			If LengthFormulaParse(ExpressionStr, Expression, Func, ValueArr) Then
+			If LengthFormulaParse(ExpressionStr, BlockOrEntity, LayerName, ValueOrFactor) Then
 				Opt_Length.Checked = True
-				Cmb_LEntity.Text = Expression
-				Cmb_LLayer.Text = Func
-				Txt_LFactor.Text = ValueArr
+				Cmb_LEntity.Text = BlockOrEntity
+				Cmb_LLayer.Text = LayerName
+				Txt_LFactor.Text = ValueOrFactor
 			End If
 		End If
 		
@@ -485,7 +482,6 @@ L0:
 	
 	Private Sub Frm_InsertFunc_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 		Me.Close()
-		oXL.XlsApp.Application.Visible = True
 		oXL.XlsApp.Application.Visible = True
 		
 	End Sub
