@@ -18,7 +18,7 @@
 	Private components As System.ComponentModel.IContainer
 	Public ToolTip1 As System.Windows.Forms.ToolTip
 	Public WithEvents Cmd_Cancel As System.Windows.Forms.Button
-	Public WithEvents Default_Renamed As System.Windows.Forms.Button
+	Public WithEvents Cmd_Default As System.Windows.Forms.Button
 	Public WithEvents Cmd_Ok As System.Windows.Forms.Button
 	Public WithEvents Option_Text_Text As System.Windows.Forms.RadioButton
 	Public WithEvents Option_Text_MText As System.Windows.Forms.RadioButton
@@ -98,7 +98,7 @@ Dim resources As System.Resources.ResourceManager = New System.Resources.Resourc
 Me.components = New System.ComponentModel.Container()
 Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
 Me.Cmd_Cancel = New System.Windows.Forms.Button
-Me.Default_Renamed = New System.Windows.Forms.Button
+Me.Cmd_Default = New System.Windows.Forms.Button
 Me.Cmd_Ok = New System.Windows.Forms.Button
 Me.Tab_Func_Sel = New System.Windows.Forms.TabControl
 Me._Tab_Func_Sel_TabPage0 = New System.Windows.Forms.TabPage
@@ -226,19 +226,19 @@ Me.Cmd_Cancel.Cursor = System.Windows.Forms.Cursors.Default
 Me.Cmd_Cancel.RightToLeft = System.Windows.Forms.RightToLeft.No
 Me.Cmd_Cancel.TabStop = True
 Me.Cmd_Cancel.Name = "Cmd_Cancel"
-Me.Default_Renamed.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-Me.Default_Renamed.Text = "&Default "
-Me.Default_Renamed.Size = New System.Drawing.Size(71, 21)
-Me.Default_Renamed.Location = New System.Drawing.Point(232, 350)
-Me.Default_Renamed.TabIndex = 1
-Me.Default_Renamed.BackColor = System.Drawing.SystemColors.Control
-Me.Default_Renamed.CausesValidation = True
-Me.Default_Renamed.Enabled = True
-Me.Default_Renamed.ForeColor = System.Drawing.SystemColors.ControlText
-Me.Default_Renamed.Cursor = System.Windows.Forms.Cursors.Default
-Me.Default_Renamed.RightToLeft = System.Windows.Forms.RightToLeft.No
-Me.Default_Renamed.TabStop = True
-Me.Default_Renamed.Name = "Default_Renamed"
+Me.Cmd_Default.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+Me.Cmd_Default.Text = "&Default "
+Me.Cmd_Default.Size = New System.Drawing.Size(71, 21)
+Me.Cmd_Default.Location = New System.Drawing.Point(232, 350)
+Me.Cmd_Default.TabIndex = 1
+Me.Cmd_Default.BackColor = System.Drawing.SystemColors.Control
+Me.Cmd_Default.CausesValidation = True
+Me.Cmd_Default.Enabled = True
+Me.Cmd_Default.ForeColor = System.Drawing.SystemColors.ControlText
+Me.Cmd_Default.Cursor = System.Windows.Forms.Cursors.Default
+Me.Cmd_Default.RightToLeft = System.Windows.Forms.RightToLeft.No
+Me.Cmd_Default.TabStop = True
+Me.Cmd_Default.Name = "Cmd_Default"
 Me.Cmd_Ok.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 Me.Cmd_Ok.Text = "&OK"
 Me.AcceptButton = Me.Cmd_Ok
@@ -1219,7 +1219,7 @@ Me._Label2_2.AutoSize = False
 Me._Label2_2.BorderStyle = System.Windows.Forms.BorderStyle.None
 Me._Label2_2.Name = "_Label2_2"
 Me.Controls.Add(Cmd_Cancel)
-Me.Controls.Add(Default_Renamed)
+Me.Controls.Add(Cmd_Default)
 Me.Controls.Add(Cmd_Ok)
 Me.Controls.Add(Tab_Func_Sel)
 Me.Tab_Func_Sel.Controls.Add(_Tab_Func_Sel_TabPage0)

@@ -116,8 +116,8 @@ L0:
 	End Sub
 	
 	Private Sub Cmd_LineClr_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cmd_LineClr.Click
-		On Error GoTo Cmd_LineClrEror
-		Dim XlsCFrm As New Frm_Color
+		On Error GoTo Cmd_LineClrError
+		Dim frm_ClrTable As New Frm_Color
 		Dim LineIndex As String = Txt_LineClrIndex.Text
 		' An empty index goes straight to the picker. A non-numeric index, or one outside 1–256,
 		' is cleared and the picker is not opened.
@@ -135,21 +135,21 @@ L0:
 		End If
 		' The picker is seeded with the current index. Its text box is read back whichever way the
 		' dialog was closed.
-		XlsCFrm.Txt_ColorIndex.Text = Txt_LineClrIndex.Text
-		XlsCFrm.ShowDialog()
-		Txt_LineClrIndex.Text = XlsCFrm.Txt_ColorIndex.Text
-		XlsCFrm.Close()
+		frm_ClrTable.Txt_ColorIndex.Text = Txt_LineClrIndex.Text
+		frm_ClrTable.ShowDialog()
+		Txt_LineClrIndex.Text = frm_ClrTable.Txt_ColorIndex.Text
+		frm_ClrTable.Close()
 		Exit Sub
 ' Any error ends the click silently and leaves the index box as it was at that point.
-Cmd_LineClrEror: 
+Cmd_LineClrError: 
 	End Sub
 	
 	Private Sub Cmd_OK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cmd_Ok.Click
-		On Error GoTo Cmd_OKEror
+		On Error GoTo Cmd_OKError
 		
 		Dim Rtn As Integer
 		Dim KeyHand As Integer
-		Dim RegResults As String
+		Dim RegValue As String
 		Dim UsePline As Short
 		Dim UseMtext As Short
 		Dim UseExcelFont As Short
@@ -234,83 +234,81 @@ Cmd_LineClrEror:
 		If Opt_TextReverse_Char.Checked Then
 			ReverseText = 2
 		End If
-		RegResults = InstallRegPathSetupKey
-		Rtn = RegCreateKeyEx(HKEY_CURRENT_USER, RegResults, 0, vbNullString, REG_OPTION_NON_VOLATILE, KEY_WRITE, SecAttr, KeyHand, 0)
-		If Rtn = 0 Then
+		Rtn = RegCreateKeyEx(HKEY_CURRENT_USER, InstallRegPathSetupKey, 0, vbNullString, REG_OPTION_NON_VOLATILE, KEY_WRITE, SecAttr, KeyHand, 0)
+		If Rtn = ERROR_SUCCESS Then
 			' LenB gives the byte count of the string, two bytes per character.
 			Rtn = RegSetValueEx(KeyHand, "LayerLine", 0, REG_SZ, Txt_LayerLine.Text, LenB(Txt_LayerLine.Text))
 			Rtn = RegSetValueEx(KeyHand, "LayerText", 0, REG_SZ, Txt_LayerText.Text, LenB(Txt_LayerText.Text))
 			Rtn = RegSetValueEx(KeyHand, "TextClrIndex", 0, REG_SZ, TextClrIndex, LenB(TextClrIndex))
 			Rtn = RegSetValueEx(KeyHand, "LineClrIndex", 0, REG_SZ, LineClrIndex, LenB(LineClrIndex))
-			RegResults = Trim(CStr(TextColorOpt))
-			Rtn = RegSetValueEx(KeyHand, "TextClrOpt", 0, REG_SZ, RegResults, LenB(RegResults))
-			RegResults = Trim(CStr(LineColorOpt))
-			Rtn = RegSetValueEx(KeyHand, "LineClrOpt", 0, REG_SZ, RegResults, LenB(RegResults))
-			RegResults = Trim(CStr(UseExcelFont))
-			Rtn = RegSetValueEx(KeyHand, "UseExcelFont", 0, REG_SZ, RegResults, LenB(RegResults))
-			RegResults = Trim(CStr(AutoCADTable))
-			Rtn = RegSetValueEx(KeyHand, "AutoCADTable", 0, REG_SZ, RegResults, LenB(RegResults))
-			RegResults = Trim(CStr(UsePline))
-			Rtn = RegSetValueEx(KeyHand, "UsePline", 0, REG_SZ, RegResults, LenB(RegResults))
-			RegResults = Trim(CStr(UseMtext))
-			Rtn = RegSetValueEx(KeyHand, "UseMText", 0, REG_SZ, RegResults, LenB(RegResults))
+			RegValue = Trim(CStr(TextColorOpt))
+			Rtn = RegSetValueEx(KeyHand, "TextClrOpt", 0, REG_SZ, RegValue, LenB(RegValue))
+			RegValue = Trim(CStr(LineColorOpt))
+			Rtn = RegSetValueEx(KeyHand, "LineClrOpt", 0, REG_SZ, RegValue, LenB(RegValue))
+			RegValue = Trim(CStr(UseExcelFont))
+			Rtn = RegSetValueEx(KeyHand, "UseExcelFont", 0, REG_SZ, RegValue, LenB(RegValue))
+			RegValue = Trim(CStr(AutoCADTable))
+			Rtn = RegSetValueEx(KeyHand, "AutoCADTable", 0, REG_SZ, RegValue, LenB(RegValue))
+			RegValue = Trim(CStr(UsePline))
+			Rtn = RegSetValueEx(KeyHand, "UsePline", 0, REG_SZ, RegValue, LenB(RegValue))
+			RegValue = Trim(CStr(UseMtext))
+			Rtn = RegSetValueEx(KeyHand, "UseMText", 0, REG_SZ, RegValue, LenB(RegValue))
 			' The module-level flags are set from the same text that is written to the registry,
 			' so they match the saved values without a reread. CBool gives True for any non-zero
 			' check state, including Indeterminate (2).
-			RegResults = Trim(CStr(Chk_Text.CheckState))
-			bHasText = CBool(RegResults)
-			Rtn = RegSetValueEx(KeyHand, "HasCellText", 0, REG_SZ, RegResults, LenB(RegResults))
-			RegResults = Trim(CStr(Chk_Border.CheckState))
-			bHasBorder = CBool(RegResults)
-			Rtn = RegSetValueEx(KeyHand, "HasCellBorders", 0, REG_SZ, RegResults, LenB(RegResults))
-			RegResults = Trim(CStr(Chk_Shading.CheckState))
-			bHasShading = CBool(RegResults)
-			Rtn = RegSetValueEx(KeyHand, "HasShading", 0, REG_SZ, RegResults, LenB(RegResults))
-			RegResults = Trim(CStr(Chk_Pattern.CheckState))
-			bHasPattern = CBool(RegResults)
-			Rtn = RegSetValueEx(KeyHand, "HasPattern", 0, REG_SZ, RegResults, LenB(RegResults))
-			RegResults = Trim(CStr(Chk_Picture.CheckState))
-			bHasPicture = CBool(RegResults)
-			Rtn = RegSetValueEx(KeyHand, "HasPicture", 0, REG_SZ, RegResults, LenB(RegResults))
-			RegResults = Trim(CStr(Chk_Chart.CheckState))
-			bHasChart = CBool(RegResults)
-			Rtn = RegSetValueEx(KeyHand, "HasChart", 0, REG_SZ, RegResults, LenB(RegResults))
-			RegResults = Trim(CStr(Chk_AutoShape.CheckState))
-			bHasAutoShape = CBool(RegResults)
-			Rtn = RegSetValueEx(KeyHand, "HasAutoShape", 0, REG_SZ, RegResults, LenB(RegResults))
+			RegValue = Trim(CStr(Chk_Text.CheckState))
+			bHasText = CBool(RegValue)
+			Rtn = RegSetValueEx(KeyHand, "HasCellText", 0, REG_SZ, RegValue, LenB(RegValue))
+			RegValue = Trim(CStr(Chk_Border.CheckState))
+			bHasBorder = CBool(RegValue)
+			Rtn = RegSetValueEx(KeyHand, "HasCellBorders", 0, REG_SZ, RegValue, LenB(RegValue))
+			RegValue = Trim(CStr(Chk_Shading.CheckState))
+			bHasShading = CBool(RegValue)
+			Rtn = RegSetValueEx(KeyHand, "HasShading", 0, REG_SZ, RegValue, LenB(RegValue))
+			RegValue = Trim(CStr(Chk_Pattern.CheckState))
+			bHasPattern = CBool(RegValue)
+			Rtn = RegSetValueEx(KeyHand, "HasPattern", 0, REG_SZ, RegValue, LenB(RegValue))
+			RegValue = Trim(CStr(Chk_Picture.CheckState))
+			bHasPicture = CBool(RegValue)
+			Rtn = RegSetValueEx(KeyHand, "HasPicture", 0, REG_SZ, RegValue, LenB(RegValue))
+			RegValue = Trim(CStr(Chk_Chart.CheckState))
+			bHasChart = CBool(RegValue)
+			Rtn = RegSetValueEx(KeyHand, "HasChart", 0, REG_SZ, RegValue, LenB(RegValue))
+			RegValue = Trim(CStr(Chk_AutoShape.CheckState))
+			bHasAutoShape = CBool(RegValue)
+			Rtn = RegSetValueEx(KeyHand, "HasAutoShape", 0, REG_SZ, RegValue, LenB(RegValue))
 			' Saved so that Load reopens the dialog on the same tab.
-			RegResults = Trim(CStr(Tab_Func_Sel.SelectedIndex))
-			Rtn = RegSetValueEx(KeyHand, "TabSel", 0, REG_SZ, RegResults, LenB(RegResults))
+			RegValue = Trim(CStr(Tab_Func_Sel.SelectedIndex))
+			Rtn = RegSetValueEx(KeyHand, "TabSel", 0, REG_SZ, RegValue, LenB(RegValue))
 			Rtn = RegSetValueEx(KeyHand, "BScaleCAD", 0, REG_SZ, Txt_Scale_CAD.Text, LenB(Txt_Scale_CAD.Text))
 			Rtn = RegSetValueEx(KeyHand, "BScaleXls", 0, REG_SZ, Txt_Scale_Excel.Text, LenB(Txt_Scale_Excel.Text))
 			Rtn = RegSetValueEx(KeyHand, "FScaleCAD", 0, REG_SZ, Txt_Font_CAD.Text, LenB(Txt_Font_CAD.Text))
 			Rtn = RegSetValueEx(KeyHand, "FScaleXls", 0, REG_SZ, Txt_Font_Excel.Text, LenB(Txt_Font_Excel.Text))
-			RegResults = Trim(CStr(Chk_AutoFitCell.CheckState))
-			Rtn = RegSetValueEx(KeyHand, "AutoFitCell", 0, REG_SZ, RegResults, LenB(RegResults))
-			RegResults = Trim(CStr(Chk_DisplayFontMap.CheckState))
-			Rtn = RegSetValueEx(KeyHand, "DisplayFontMap", 0, REG_SZ, RegResults, LenB(RegResults))
-			RegResults = Trim(CStr(ReverseExcel))
-			Rtn = RegSetValueEx(KeyHand, "ReverseExcel", 0, REG_SZ, RegResults, LenB(RegResults))
-			RegResults = Trim(CStr(ReverseText))
-			Rtn = RegSetValueEx(KeyHand, "ReverseText", 0, REG_SZ, RegResults, LenB(RegResults))
+			RegValue = Trim(CStr(Chk_AutoFitCell.CheckState))
+			Rtn = RegSetValueEx(KeyHand, "AutoFitCell", 0, REG_SZ, RegValue, LenB(RegValue))
+			RegValue = Trim(CStr(Chk_DisplayFontMap.CheckState))
+			Rtn = RegSetValueEx(KeyHand, "DisplayFontMap", 0, REG_SZ, RegValue, LenB(RegValue))
+			RegValue = Trim(CStr(ReverseExcel))
+			Rtn = RegSetValueEx(KeyHand, "ReverseExcel", 0, REG_SZ, RegValue, LenB(RegValue))
+			RegValue = Trim(CStr(ReverseText))
+			Rtn = RegSetValueEx(KeyHand, "ReverseText", 0, REG_SZ, RegValue, LenB(RegValue))
 			Rtn = RegCloseKey(KeyHand)
 		End If
 		' Closing raises FormClosed, which also makes the Excel window visible.
 		Me.Close()
 		oXL.XlsApp.Application.Visible = True
-		oXL.XlsApp.Application.Visible = True
 		Exit Sub
-Cmd_OKEror: 
+Cmd_OKError: 
 		MsgBox("Saving setting fails.", MsgBoxStyle.Critical, "AutoXlsTable")
 		' The key is closed only when Rtn still holds 0 from the last registry call.
-		If Rtn = 0 Then
+		If Rtn = ERROR_SUCCESS Then
 			Rtn = RegCloseKey(KeyHand)
 		End If
 	End Sub
 	
 	Private Sub Cmd_TxtClr_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cmd_TxtClr.Click
-		On Error GoTo Cmd_TxtClrEror
-		Dim XlsCFrm As New Frm_Color
+		On Error GoTo Cmd_TxtClrError
+		Dim frm_ClrTable As New Frm_Color
 		Dim TextIndex As String = Txt_TxtClrIndex.Text
 		' An empty index goes straight to the picker. A non-numeric index, or one outside 1–256,
 		' is cleared and the picker is not opened.
@@ -327,13 +325,13 @@ Cmd_OKEror:
 			End If
 		End If
 		' The picker's text box is read back whichever way the dialog was closed.
-		XlsCFrm.Txt_ColorIndex.Text = Txt_TxtClrIndex.Text
-		XlsCFrm.ShowDialog()
-		Txt_TxtClrIndex.Text = XlsCFrm.Txt_ColorIndex.Text
-		XlsCFrm.Close()
+		frm_ClrTable.Txt_ColorIndex.Text = Txt_TxtClrIndex.Text
+		frm_ClrTable.ShowDialog()
+		Txt_TxtClrIndex.Text = frm_ClrTable.Txt_ColorIndex.Text
+		frm_ClrTable.Close()
 		
 		Exit Sub
-Cmd_TxtClrEror: 
+Cmd_TxtClrError: 
 	End Sub
 	
 	''' <summary>
@@ -440,155 +438,154 @@ Cmd_TxtClrEror:
 		Dim KeyHand, Rtn As Integer
 		Dim lpcbData As Integer
 		Dim lpType As Integer
-		Dim Bufer As String
+		Dim RegValue As String
 		
 		Rtn = RegOpenKeyEx(HKEY_CURRENT_USER, InstallRegPathSetupKey, 0, KEY_READ, KeyHand)
-		If Rtn = 0 Then
+		If Rtn = ERROR_SUCCESS Then
 			' RegQueryValueEx overwrites lpcbData with the size it read, so the 255-character
 			' capacity is restored before each query.
 			lpcbData = 255
-			Bufer = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "HasCellText", 0, lpType, Bufer, lpcbData)
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "HasCellText", 0, lpType, RegValue, lpcbData)
 			' Only numeric REG_SZ values are applied. CBool maps "0" to False and any other number
 			' to True.
-			If lpType = REG_SZ And IsNumeric(Trim(Bufer)) Then
-				bHasText = CBool(Bufer)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				bHasText = CBool(RegValue)
 			End If
 			lpcbData = 255
-			Bufer = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "HasCellBorders", 0, lpType, Bufer, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(Bufer)) Then
-				bHasBorder = CBool(Bufer)
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "HasCellBorders", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				bHasBorder = CBool(RegValue)
 			End If
 			lpcbData = 255
-			Bufer = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "HasShading", 0, lpType, Bufer, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(Bufer)) Then
-				bHasShading = CBool(Bufer)
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "HasShading", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				bHasShading = CBool(RegValue)
 			End If
 			lpcbData = 255
-			Bufer = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "HasPattern", 0, lpType, Bufer, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(Bufer)) Then
-				bHasPattern = CBool(Bufer)
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "HasPattern", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				bHasPattern = CBool(RegValue)
 			End If
 			lpcbData = 255
-			Bufer = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "HasAutoShape", 0, lpType, Bufer, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(Bufer)) Then
-				bHasAutoShape = CBool(Bufer)
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "HasAutoShape", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				bHasAutoShape = CBool(RegValue)
 			End If
 			lpcbData = 255
-			Bufer = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "HasPicture", 0, lpType, Bufer, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(Bufer)) Then
-				bHasPicture = CBool(Bufer)
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "HasPicture", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				bHasPicture = CBool(RegValue)
 			End If
 			lpcbData = 255
-			Bufer = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "HasChart", 0, lpType, Bufer, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(Bufer)) Then
-				bHasChart = CBool(Bufer)
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "HasChart", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				bHasChart = CBool(RegValue)
 			End If
 			Rtn = RegCloseKey(KeyHand)
 		End If
 	End Sub
 	
 	Private Sub Frm_Setup_All_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-		On Error GoTo Frm_SetupEror
+		On Error GoTo Frm_SetupError
 		Dim Rtn As Integer = 1
 		
 		Dim KeyHand As Integer
-		Dim RegResults As String
+		Dim RegValue As String
 		Dim lpcbData As Integer
 		Dim lpType As Integer
 		' Reset to 0 so that a missing TextClrOpt or LineClrOpt selects By Layer below.
 		TextColorOpt = 0
 		LineColorOpt = 0
 		
-		RegResults = InstallRegPathSetupKey
 		
-		Rtn = RegOpenKeyEx(HKEY_CURRENT_USER, RegResults, 0, KEY_READ, KeyHand)
-		If Rtn = 0 Then
+		Rtn = RegOpenKeyEx(HKEY_CURRENT_USER, InstallRegPathSetupKey, 0, KEY_READ, KeyHand)
+		If Rtn = ERROR_SUCCESS Then
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
+			RegValue = New String(Chr(0), lpcbData)
 			' TabSel is read first. Any conversion error or out-of-range tab index jumps to the
 			' handler, and every value after it is left unread.
-			Rtn = RegQueryValueEx(KeyHand, "TabSel", 0, lpType, RegResults, lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "TabSel", 0, lpType, RegValue, lpcbData)
 			If lpType = REG_SZ Then
-				Tab_Func_Sel.SelectedIndex = CShort(Trim(RegResults))
+				Tab_Func_Sel.SelectedIndex = CShort(Trim(RegValue))
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "BScaleCAD", 0, lpType, RegResults, lpcbData)
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "BScaleCAD", 0, lpType, RegValue, lpcbData)
 			If lpType = REG_SZ Then
-				Txt_Scale_CAD.Text = Trim(RegResults)
+				Txt_Scale_CAD.Text = Trim(RegValue)
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "BScaleXls", 0, lpType, RegResults, lpcbData)
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "BScaleXls", 0, lpType, RegValue, lpcbData)
 			If lpType = REG_SZ Then
-				Txt_Scale_Excel.Text = Trim(RegResults)
+				Txt_Scale_Excel.Text = Trim(RegValue)
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "FScaleCAD", 0, lpType, RegResults, lpcbData)
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "FScaleCAD", 0, lpType, RegValue, lpcbData)
 			If lpType = REG_SZ Then
-				Txt_Font_CAD.Text = Trim(RegResults)
+				Txt_Font_CAD.Text = Trim(RegValue)
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "FScaleXls", 0, lpType, RegResults, lpcbData)
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "FScaleXls", 0, lpType, RegValue, lpcbData)
 			If lpType = REG_SZ Then
-				Txt_Font_Excel.Text = Trim(RegResults)
+				Txt_Font_Excel.Text = Trim(RegValue)
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "LayerLine", 0, lpType, RegResults, lpcbData)
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "LayerLine", 0, lpType, RegValue, lpcbData)
 			If lpType = REG_SZ Then
-				Txt_LayerLine.Text = Trim(RegResults)
+				Txt_LayerLine.Text = Trim(RegValue)
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "LayerText", 0, lpType, RegResults, lpcbData)
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "LayerText", 0, lpType, RegValue, lpcbData)
 			If lpType = REG_SZ Then
-				Txt_LayerText.Text = Trim(RegResults)
+				Txt_LayerText.Text = Trim(RegValue)
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "TextClrIndex", 0, lpType, RegResults, lpcbData)
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "TextClrIndex", 0, lpType, RegValue, lpcbData)
 			If lpType = REG_SZ Then
-				Txt_TxtClrIndex.Text = SetColor(Txt_TxtClrIndex.Text, RegResults)
+				Txt_TxtClrIndex.Text = SetColor(Txt_TxtClrIndex.Text, RegValue)
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "LineClrIndex", 0, lpType, RegResults, lpcbData)
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "LineClrIndex", 0, lpType, RegValue, lpcbData)
 			If lpType = REG_SZ Then
-				Txt_LineClrIndex.Text = SetColor(Txt_LineClrIndex.Text, RegResults)
+				Txt_LineClrIndex.Text = SetColor(Txt_LineClrIndex.Text, RegValue)
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "TextClrOpt", 0, lpType, RegResults, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(RegResults)) Then
-				TextColorOpt = CShort(Trim(RegResults))
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "TextClrOpt", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				TextColorOpt = CShort(Trim(RegValue))
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "LineClrOpt", 0, lpType, RegResults, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(RegResults)) Then
-				LineColorOpt = CShort(Trim(RegResults))
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "LineClrOpt", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				LineColorOpt = CShort(Trim(RegValue))
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "AutoFitCell", 0, lpType, RegResults, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(RegResults)) Then
-				Chk_AutoFitCell.CheckState = CShort(Trim(RegResults))
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "AutoFitCell", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				Chk_AutoFitCell.CheckState = CShort(Trim(RegValue))
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "UsePline", 0, lpType, RegResults, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(RegResults)) Then
-				If CShort(Trim(RegResults)) = 1 Then
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "UsePline", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				If CShort(Trim(RegValue)) = 1 Then
 					Option_Border_Pline.Checked = True
 					Option_Border_Line.Checked = False
 				Else
@@ -597,10 +594,10 @@ Cmd_TxtClrEror:
 				End If
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "UseMText", 0, lpType, RegResults, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(RegResults)) Then
-				If CShort(Trim(RegResults)) = 1 Then
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "UseMText", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				If CShort(Trim(RegValue)) = 1 Then
 					Option_Text_MText.Checked = True
 					Option_Text_Text.Checked = False
 				Else
@@ -609,10 +606,10 @@ Cmd_TxtClrEror:
 				End If
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "UseExcelFont", 0, lpType, RegResults, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(RegResults)) Then
-				If CShort(Trim(RegResults)) = 1 Then
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "UseExcelFont", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				If CShort(Trim(RegValue)) = 1 Then
 					Opt_ExcelFont.Checked = True
 					Opt_AcadFont.Checked = False
 					' Setting Checked to the value it already holds raises no CheckedChanged. The
@@ -626,10 +623,10 @@ Cmd_TxtClrEror:
 				End If
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "ReverseExcel", 0, lpType, RegResults, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(RegResults)) Then
-				If CShort(Trim(RegResults)) = 1 Then
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "ReverseExcel", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				If CShort(Trim(RegValue)) = 1 Then
 					Opt_ExcelReverse_Nor.Checked = False
 					Opt_ExcelReverse_Rev.Checked = True
 				Else
@@ -638,16 +635,16 @@ Cmd_TxtClrEror:
 				End If
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "ReverseText", 0, lpType, RegResults, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(RegResults)) Then
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "ReverseText", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
 				' 0 is Normal, 1 is Words Reversed, and any other number is Characters Reversed.
-				If CShort(Trim(RegResults)) = 0 Then
+				If CShort(Trim(RegValue)) = 0 Then
 					Opt_TextReverse_Nor.Checked = True
 					Opt_TextReverse_Word.Checked = False
 					Opt_TextReverse_Char.Checked = False
 				Else
-					If CShort(Trim(RegResults)) = 1 Then
+					If CShort(Trim(RegValue)) = 1 Then
 						Opt_TextReverse_Nor.Checked = False
 						Opt_TextReverse_Word.Checked = True
 						Opt_TextReverse_Char.Checked = False
@@ -660,76 +657,76 @@ Cmd_TxtClrEror:
 			End If
 			
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "HasCellText", 0, lpType, RegResults, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(RegResults)) Then
-				Chk_Text.CheckState = CShort(Trim(RegResults))
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "HasCellText", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				Chk_Text.CheckState = CShort(Trim(RegValue))
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "HasCellBorders", 0, lpType, RegResults, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(RegResults)) Then
-				Chk_Border.CheckState = CShort(Trim(RegResults))
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "HasCellBorders", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				Chk_Border.CheckState = CShort(Trim(RegValue))
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "HasShading", 0, lpType, RegResults, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(RegResults)) Then
-				Chk_Shading.CheckState = CShort(Trim(RegResults))
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "HasShading", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				Chk_Shading.CheckState = CShort(Trim(RegValue))
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "HasPattern", 0, lpType, RegResults, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(RegResults)) Then
-				Chk_Pattern.CheckState = CShort(Trim(RegResults))
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "HasPattern", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				Chk_Pattern.CheckState = CShort(Trim(RegValue))
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "HasAutoShape", 0, lpType, RegResults, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(RegResults)) Then
-				Chk_AutoShape.CheckState = CShort(Trim(RegResults))
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "HasAutoShape", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				Chk_AutoShape.CheckState = CShort(Trim(RegValue))
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "HasPicture", 0, lpType, RegResults, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(RegResults)) Then
-				Chk_Picture.CheckState = CShort(Trim(RegResults))
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "HasPicture", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				Chk_Picture.CheckState = CShort(Trim(RegValue))
 			End If
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "HasChart", 0, lpType, RegResults, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(RegResults)) Then
-				Chk_Chart.CheckState = CShort(Trim(RegResults))
-			End If
-			
-			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "AutoFitCell", 0, lpType, RegResults, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(RegResults)) Then
-				Chk_AutoFitCell.CheckState = CShort(Trim(RegResults))
-			End If
-			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "DisplayFontMap", 0, lpType, RegResults, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(RegResults)) Then
-				Chk_DisplayFontMap.CheckState = CShort(Trim(RegResults))
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "HasChart", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				Chk_Chart.CheckState = CShort(Trim(RegValue))
 			End If
 			
 			lpcbData = 255
-			RegResults = New String(Chr(0), lpcbData)
-			Rtn = RegQueryValueEx(KeyHand, "AutoCADTable", 0, lpType, RegResults, lpcbData)
-			If lpType = REG_SZ And IsNumeric(Trim(RegResults)) Then
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "AutoFitCell", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				Chk_AutoFitCell.CheckState = CShort(Trim(RegValue))
+			End If
+			lpcbData = 255
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "DisplayFontMap", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
+				Chk_DisplayFontMap.CheckState = CShort(Trim(RegValue))
+			End If
+			
+			lpcbData = 255
+			RegValue = New String(Chr(0), lpcbData)
+			Rtn = RegQueryValueEx(KeyHand, "AutoCADTable", 0, lpType, RegValue, lpcbData)
+			If lpType = REG_SZ And IsNumeric(Trim(RegValue)) Then
 				' A value of 1 clears both table-style radios, 2 selects Anonymous Block and 3
 				' selects CAD Table. Other values keep the designer default.
-				If CShort(Trim(RegResults)) = 1 Then
+				If CShort(Trim(RegValue)) = 1 Then
 					Opt_Anon.Checked = False
 					Opt_ACAD.Checked = False
 				End If
-				If CShort(Trim(RegResults)) = 2 Then
+				If CShort(Trim(RegValue)) = 2 Then
 					Opt_Anon.Checked = True
 					Opt_ACAD.Checked = False
 				End If
-				If CShort(Trim(RegResults)) = 3 Then
+				If CShort(Trim(RegValue)) = 3 Then
 					Opt_Anon.Checked = False
 					Opt_ACAD.Checked = True
 				End If
@@ -758,14 +755,14 @@ Cmd_TxtClrEror:
 				Opt_LineClrByAcad.Checked = True
 		End Select
 		Exit Sub
-Frm_SetupEror: 
+Frm_SetupError: 
 		MsgBox("Reading setting fails.", MsgBoxStyle.Critical, "AutoXlsTable")
-		If Rtn = 0 Then
+		If Rtn = ERROR_SUCCESS Then
 			Rtn = RegCloseKey(KeyHand)
 		End If
 	End Sub
 	
-	Private Sub Default_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Default_Renamed.Click
+	Private Sub Cmd_Default_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cmd_Default.Click
 		Dim Ans As MsgBoxResult
 		Ans = MsgBox("Are you sure? This will clear your setup data!", MsgBoxStyle.YesNoCancel)
 		' Only Yes resets the settings; No and Cancel keep the current ones. Nothing is written to
@@ -821,7 +818,6 @@ Frm_SetupEror:
 	''' </summary>
 	Private Sub Frm_Setup_All_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 		Me.Close()
-		oXL.XlsApp.Application.Visible = True
 		oXL.XlsApp.Application.Visible = True
 	End Sub
 

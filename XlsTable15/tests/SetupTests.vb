@@ -95,10 +95,10 @@ Public Class SetupTests
                                                        f.Txt_Scale_CAD.Text = "7"
                                                        f.Opt_TxtClrByAcad.Checked = True
                                                        Answer = DialogResult.No
-                                                       f.Default_Renamed.PerformClick()
+                                                       f.Cmd_Default.PerformClick()
                                                        Assert.Equal("7", f.Txt_Scale_CAD.Text)
                                                        Answer = DialogResult.Yes
-                                                       f.Default_Renamed.PerformClick()
+                                                       f.Cmd_Default.PerformClick()
                                                        Assert.Equal("1", f.Txt_Scale_CAD.Text)
                                                        Assert.True(f.Opt_TxtClrByLayer.Checked And Not f.Cmd_TxtClr.Enabled)
                                                        Assert.True(f.Option_Border_Pline.Checked And f.Opt_Anon.Checked)
