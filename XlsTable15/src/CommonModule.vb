@@ -16,7 +16,7 @@ Module CommonModule
     Public Const REG_OPTION_NON_VOLATILE As Integer = 0
     Public Const ERROR_SUCCESS As Integer = 0
     Private Const ERROR_FILE_NOT_FOUND As Integer = 2
-    Private Const CadWindowTitle As String = "{8f16750d-97df-4e1e-b002-1c4fce0bcebe}"
+    Public Const CadWindowTitle As String = "{8f16750d-97df-4e1e-b002-1c4fce0bcebe}"
 
     Public Structure SECURITY_ATTRIBUTES
         Public nLength As Integer

@@ -3,13 +3,12 @@ Partial Friend Class Frm_Msg
     Private Sub Cmd_SendMsg_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cmd_SendMsg.Click
         On Error GoTo err_
         Dim mainHandle As Integer
-        Dim lRes As Long
 
-        mainHandle = CInt(FindWindow(vbNullString, "{8f16750d-97df-4e1e-b002-1c4fce0bcebe}"))
+        mainHandle = CInt(FindWindow(vbNullString, CadWindowTitle))
         ' Zero means no window has that title, so nothing is sent.
         If mainHandle <> 0 Then
             Txt_Function.Text = "Hello,World!"
-            lRes = SendMessage(mainHandle, &H4C9, CLng(Txt_Function.Handle), CLng(Txt_Result.Handle))
+            SendMessage(mainHandle, &H4C9, CLng(Txt_Function.Handle), CLng(Txt_Result.Handle))
         End If
 
         Exit Sub
@@ -19,13 +18,12 @@ err_:
     Private Sub Frm_Msg_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         On Error GoTo err_
         Dim mainHandle As Integer
-        Dim lRes As Long
 
-        mainHandle = CInt(FindWindow(vbNullString, "{8f16750d-97df-4e1e-b002-1c4fce0bcebe}"))
+        mainHandle = CInt(FindWindow(vbNullString, CadWindowTitle))
         If mainHandle <> 0 Then
             ' Hands the main window this box's handle, so text it writes here arrives through
             ' Txt_Msg_TextChanged.
-            lRes = SendMessage(mainHandle, &H4CC, CLng(Txt_Msg.Handle), 0)
+            SendMessage(mainHandle, &H4CC, CLng(Txt_Msg.Handle), 0)
         End If
 
         Exit Sub
@@ -41,22 +39,16 @@ err_:
 
     Private Sub Txt_Msg_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Txt_Msg.TextChanged
         On Error Resume Next
-        Dim Flag As Boolean
-        Dim bFlag As Boolean
         ' Exact match is tested first because InStr would also accept it. Exact text passes False
         ' to both calls, while text merely containing the marker passes True.
         If Trim(Txt_Msg.Text) = "{40818618-BF95-483b-9919-1B2B5467EA4E}" Then
-            bFlag = False
-            SetDateAndNumHAlign(bFlag)
-            Flag = False
-            TransAllDataToAcad(Flag)
+            SetDateAndNumHAlign(False)
+            TransAllDataToAcad(False)
             ' Clearing the box raises TextChanged again, but empty text matches neither branch.
             Txt_Msg.Text = ""
         ElseIf InStr(1, Trim(Txt_Msg.Text), "{40818618-BF95-483b-9919-1B2B5467EA4E}", CompareMethod.Text) > 0 Then
-            bFlag = True
-            SetDateAndNumHAlign(bFlag)
-            Flag = True
-            TransAllDataToAcad(Flag)
+            SetDateAndNumHAlign(True)
+            TransAllDataToAcad(True)
             Txt_Msg.Text = ""
         End If
     End Sub
