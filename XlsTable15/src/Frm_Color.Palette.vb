@@ -565,7 +565,6 @@ PROC_ERR:
         On Error GoTo PROC_ERR
         Me.Close()
         oXL.XlsApp.Application.Visible = True
-        oXL.XlsApp.Application.Visible = True
 
 PROC_EXIT:
         Exit Sub
@@ -574,7 +573,6 @@ PROC_EXIT:
 ' closing fails.
 PROC_ERR:
         Me.Close()
-        oXL.XlsApp.Application.Visible = True
         oXL.XlsApp.Application.Visible = True
         Resume PROC_EXIT
 
@@ -744,7 +742,6 @@ PROC_ERR:
     ''' </summary>
     Private Sub Frm_Color_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.Close()
-        oXL.XlsApp.Application.Visible = True
         oXL.XlsApp.Application.Visible = True
 
     End Sub

@@ -13,7 +13,7 @@ Friend Class Frm_Font
 		On Error GoTo ErrHandler
 		' Converts the spreadsheet point size to the drawing text height with the fixed factor
 		' 0.69, so 10 becomes 6.9. Any error leaves the height box unchanged.
-		Txt_AcadFontSize.Text = CStr(System.Convert.ToDouble(VB.Val(Cmb_ExcelFontSize.Text)) * 0.69)
+		Txt_AcadFontSize.Text = CStr(VB.Val(Cmb_ExcelFontSize.Text) * 0.69)
 ErrHandler: 
 	End Sub
 	
@@ -26,7 +26,6 @@ ErrHandler:
 	
 		On Error GoTo ErrHandler
 		Dim Stat As Integer
-		Dim p_String As String
 		Dim Value As String
 		Dim BValue As String
 		Dim RetVal As Integer
@@ -45,8 +44,7 @@ ErrHandler:
 		Cell.Font.Size = VB.Val(Cmb_ExcelFontSize.Text)
 		Cell = Nothing
 		Stat = 1
-		p_String = InstallRegPathSetupKey
-		Stat = RegCreateKeyEx(HKEY_CURRENT_USER, p_String, 0, vbNullString, 0, KEY_SET_VALUE, SecAttr, RetVal, 0)
+		Stat = RegCreateKeyEx(HKEY_CURRENT_USER, InstallRegPathSetupKey, 0, vbNullString, REG_OPTION_NON_VOLATILE, KEY_SET_VALUE, SecAttr, RetVal, 0)
 		If Stat = ERROR_SUCCESS Then
 			RegSetValueEx(RetVal, "SizeType", 0, REG_SZ, Value, LenB(Value))
 			' Stored as text so that the load step can read them back with IsNumeric.
@@ -64,14 +62,13 @@ ErrHandler:
 ErrHandler: 
 		Me.Close()
 		oXL.XlsApp.Application.Visible = True
-		oXL.XlsApp.Application.Visible = True
 	End Sub
 	
 	Private Sub Frm_Font_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		
 		On Error GoTo ErrHandler
 		Dim Stat As Integer
-		Dim p_String As String
+		Dim RegValue As String
 		Dim RetVal As Integer
 		Dim length As Integer
 		Stat = 1
@@ -85,15 +82,15 @@ ErrHandler:
 		Stat = RegOpenKeyEx(HKEY_CURRENT_USER, InstallRegPathSetupKey, 0, KEY_QUERY_VALUE, RetVal)
 		If Stat = ERROR_SUCCESS Then
 			length = 255
-			p_String = New String(Chr(0), length)
-			RegQueryValueEx(RetVal, "FontSizeOpt", 0, Stat, p_String, length)
+			RegValue = New String(Chr(0), length)
+			RegQueryValueEx(RetVal, "FontSizeOpt", 0, Stat, RegValue, length)
 			' Stat now receives the stored value type. The value is applied only when it is a
 			' numeric string.
-			If Stat = REG_SZ And IsNumeric(Trim(p_String)) Then FontSizeOpt = CShort(Trim(p_String))
+			If Stat = REG_SZ And IsNumeric(Trim(RegValue)) Then FontSizeOpt = CShort(Trim(RegValue))
 			length = 255
-			p_String = New String(Chr(0), length)
-			RegQueryValueEx(RetVal, "FontOpt", 0, Stat, p_String, length)
-			If Stat = REG_SZ And IsNumeric(Trim(p_String)) Then FontOpt = CShort(Trim(p_String))
+			RegValue = New String(Chr(0), length)
+			RegQueryValueEx(RetVal, "FontOpt", 0, Stat, RegValue, length)
+			If Stat = REG_SZ And IsNumeric(Trim(RegValue)) Then FontOpt = CShort(Trim(RegValue))
 			RegCloseKey(RetVal)
 		End If
 		
@@ -124,7 +121,7 @@ ErrHandler:
 		
 
 		
-		Txt_AcadFontSize.Text = CStr(System.Convert.ToDouble(VB.Val(Cmb_ExcelFontSize.Text)) * 0.69)
+		Txt_AcadFontSize.Text = CStr(VB.Val(Cmb_ExcelFontSize.Text) * 0.69)
 		Exit Sub
 ErrHandler: 
 	End Sub
@@ -172,7 +169,6 @@ ErrHandler:
 
     Private Sub Frm_Font_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         Me.Close()
-        oXL.XlsApp.Application.Visible = True
         oXL.XlsApp.Application.Visible = True
     End Sub
 End Class

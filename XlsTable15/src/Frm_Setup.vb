@@ -49,7 +49,7 @@ LocErr:
         Dim ret As Integer = 1
 
         Dim NewKeyHandle As Integer
-        Dim SecForSectiveRights As CommonModule.SECURITY_ATTRIBUTES
+        Dim SecAttr As CommonModule.SECURITY_ATTRIBUTES
         Const HKEY_CURRENT_USER As Integer = &H80000001
         Const KEY_SET_VALUE As Integer = &H2
         Const REG_OPTION_NON_VOLATILE As Integer = &H0
@@ -253,7 +253,7 @@ LocErr:
         If Trim(Txt_LineClrIndex.Text) = "" Then Txt_LineClrIndex.Text = " "
 
         'Create registry key
-        ret = CommonModule.RegCreateKeyEx(HKEY_CURRENT_USER, CommonModule.InstallRegPathSetupKey, 0, vbNullString, REG_OPTION_NON_VOLATILE, KEY_SET_VALUE, SecForSectiveRights, NewKeyHandle, 0)
+        ret = CommonModule.RegCreateKeyEx(HKEY_CURRENT_USER, CommonModule.InstallRegPathSetupKey, 0, vbNullString, REG_OPTION_NON_VOLATILE, KEY_SET_VALUE, SecAttr, NewKeyHandle, 0)
 
         ' If the key cannot be created, nothing is written, no message is shown, and the dialog
         ' still closes.
@@ -376,7 +376,7 @@ LocErr:
             ' null-filled buffer must be reset before every query.
             BufferSize = 255
 
-            VarStr_Value = New String(CType(Chr(0), Char), BufferSize)
+            VarStr_Value = New String(Chr(0), BufferSize)
 
             '获取图层LAYERLINE名称
             CommonModule.RegQueryValueEx(NewKeyHandle, "LayerLine", 0, Valuetype, VarStr_Value, BufferSize)
@@ -384,7 +384,7 @@ LocErr:
             If Valuetype = REG_SZ Then Txt_LayerLine.Text = Trim(VarStr_Value)
 
             BufferSize = 255
-            VarStr_Value = New String(CType(Chr(0), Char), BufferSize)
+            VarStr_Value = New String(Chr(0), BufferSize)
 
             '获取图层LayerText名称
             CommonModule.RegQueryValueEx(NewKeyHandle, "LayerText", 0, Valuetype, VarStr_Value, BufferSize)
@@ -392,7 +392,7 @@ LocErr:
             If Valuetype = REG_SZ Then Txt_LayerText.Text = Trim(VarStr_Value)
 
             BufferSize = 255
-            VarStr_Value = New String(CType(Chr(0), Char), BufferSize)
+            VarStr_Value = New String(Chr(0), BufferSize)
 
             '获取文字颜色索引号
             CommonModule.RegQueryValueEx(NewKeyHandle, "TextClrIndex", 0, Valuetype, VarStr_Value, BufferSize)
@@ -440,7 +440,7 @@ LocErr:
             End If
 
             BufferSize = 255
-            VarStr_Value = New String(CType(Chr(0), Char), BufferSize)
+            VarStr_Value = New String(Chr(0), BufferSize)
             '获取线条颜色索引号
             CommonModule.RegQueryValueEx(NewKeyHandle, "LineClrIndex", 0, Valuetype, VarStr_Value, BufferSize)
 
@@ -485,7 +485,7 @@ LocErr:
             End If
 
             BufferSize = 255
-            VarStr_Value = New String(CType(Chr(0), Char), BufferSize)
+            VarStr_Value = New String(Chr(0), BufferSize)
             '获取文字颜色选项
             CommonModule.RegQueryValueEx(NewKeyHandle, "TextClrOpt", 0, Valuetype, VarStr_Value, BufferSize)
 
@@ -493,21 +493,21 @@ LocErr:
             TextColorOpt = CShort(Trim(VarStr_Value))
 
             BufferSize = 255
-            VarStr_Value = New String(CType(Chr(0), Char), BufferSize)
+            VarStr_Value = New String(Chr(0), BufferSize)
             '获取线条颜色选项
             CommonModule.RegQueryValueEx(NewKeyHandle, "LineClrOpt", 0, Valuetype, VarStr_Value, BufferSize)
             If Valuetype = REG_SZ And IsNumeric(Trim(VarStr_Value)) Then _
             LineColorOpt = CShort(Trim(VarStr_Value))
 
             BufferSize = 255
-            VarStr_Value = New String(CType(Chr(0), Char), BufferSize)
+            VarStr_Value = New String(Chr(0), BufferSize)
             '获取精度
             CommonModule.RegQueryValueEx(NewKeyHandle, "Decimal", 0, Valuetype, VarStr_Value, BufferSize)
             If Valuetype = REG_SZ And IsNumeric(Trim(VarStr_Value)) Then _
             Txt_Decimal.Text = Trim(VarStr_Value)
 
             BufferSize = 255
-            VarStr_Value = New String(CType(Chr(0), Char), BufferSize)
+            VarStr_Value = New String(Chr(0), BufferSize)
             '获取单元格边框选项
             CommonModule.RegQueryValueEx(NewKeyHandle, "HasCellBorders", 0, Valuetype, VarStr_Value, BufferSize)
 
@@ -515,7 +515,7 @@ LocErr:
             Chk_CellBorders.CheckState = CShort(Trim(VarStr_Value))
 
             BufferSize = 255
-            VarStr_Value = New String(CType(Chr(0), Char), BufferSize)
+            VarStr_Value = New String(Chr(0), BufferSize)
             '获取单元格文字选项
             CommonModule.RegQueryValueEx(NewKeyHandle, "HasCellText", 0, Valuetype, VarStr_Value, BufferSize)
 
@@ -523,7 +523,7 @@ LocErr:
             Chk_CellText.CheckState = CShort(Trim(VarStr_Value))
 
             BufferSize = 255
-            VarStr_Value = New String(CType(Chr(0), Char), BufferSize)
+            VarStr_Value = New String(Chr(0), BufferSize)
             '获取比例
             CommonModule.RegQueryValueEx(NewKeyHandle, "ConvertScale", 0, Valuetype, VarStr_Value, BufferSize)
 

@@ -26,13 +26,13 @@ Partial Friend Class Frm_WidthAndHeight
 			Exit Sub
 		End If
 
-		Dim str1 As String
+		Dim SizeType As String
 		' "0" stores the spreadsheet mode and "1" the CAD mode. The Load handler reads "0" as
 		' spreadsheet and any other non-empty value as CAD.
 		If Opt_Excel.Checked = True Then
-			str1 = "0"
+			SizeType = "0"
 		Else
-			str1 = "1"
+			SizeType = "1"
 		End If
 
 		' Only the spreadsheet boxes are read here. A CAD width reaches Txt_ExcelWidth only
@@ -41,15 +41,14 @@ Partial Friend Class Frm_WidthAndHeight
 		oXL.XlsApp.Selection.ColumnWidth = Val(Txt_ExcelWidth.Text)
 		'保存设置
 
-		RetCode = RegCreateKeyEx(HKEY_CURRENT_USER, InstallRegPathSetupKey, 0, Nothing, REG_OPTION_NON_VOLATILE, 2, lpSecurityAttributes, hKey, 0)
+		RetCode = RegCreateKeyEx(HKEY_CURRENT_USER, InstallRegPathSetupKey, 0, Nothing, REG_OPTION_NON_VOLATILE, KEY_SET_VALUE, lpSecurityAttributes, hKey, 0)
 		If RetCode = ERROR_SUCCESS Then
-			RegSetValueEx(hKey, "SizeType", 0, REG_SZ, str1, LenB(str1))
+			RegSetValueEx(hKey, "SizeType", 0, REG_SZ, SizeType, LenB(SizeType))
 			'进行清理工作
 			RegCloseKey(hKey)
 		End If
 		Me.Close()
 		oXL.XlsApp.Application.Visible = True
-        oXL.XlsApp.Application.Visible = True
     End Sub
 
     Private Sub Frm_WidthAndHeight_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
@@ -57,20 +56,20 @@ Partial Friend Class Frm_WidthAndHeight
 
         Dim RetCode As Integer
         Dim hKey As Integer
-        Dim str As String
+        Dim SizeType As String
         Dim lpValueLen As Integer
         Dim lpType As Integer
 
-        RetCode = RegOpenKeyEx(HKEY_CURRENT_USER, InstallRegPathSetupKey, 0, 1, hKey)
+        RetCode = RegOpenKeyEx(HKEY_CURRENT_USER, InstallRegPathSetupKey, 0, KEY_QUERY_VALUE, hKey)
         If RetCode = ERROR_SUCCESS Then
             lpValueLen = 255
-            str = New String(Chr(0), lpValueLen)
+            SizeType = New String(Chr(0), lpValueLen)
 
-            RegQueryValueEx(hKey, "SizeType", 0, lpType, str, lpValueLen)
+            RegQueryValueEx(hKey, "SizeType", 0, lpType, SizeType, lpValueLen)
 
             ' With no stored value neither option is checked, so all four boxes stay enabled.
             If lpValueLen > 0 Then
-                If StrComp(Strings.Left(str, lpValueLen), "0", CompareMethod.Text) = 0 Then
+                If StrComp(Strings.Left(SizeType, lpValueLen), "0", CompareMethod.Text) = 0 Then
                     Opt_Excel.Checked = True
                 Else
                     Opt_CAD.Checked = True
@@ -152,14 +151,14 @@ EnterSelectError:
 
     Private Sub Txt_CADWidth_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Txt_CADWidth.Leave
         On Error GoTo LeaveSelectError
-        Dim INT_Char As Double
+        Dim CadWidth As Double
         Dim INT_Margin As Integer
         Dim Double_ExcelWidth As Double
 
-        INT_Char = Val(Txt_CADWidth.Text)
+        CadWidth = Val(Txt_CADWidth.Text)
         ' CAD width to spreadsheet width: 30 gives 30 / 0.75 = 40, minus 5 = 35, Int(35 / 2) = 17,
         ' 17 * 0.25 = 4.25, and 35 is odd so 4.25 + 0.12 = 4.37.
-        INT_Margin = Int(INT_Char / 0.75)
+        INT_Margin = Int(CadWidth / 0.75)
         INT_Margin = INT_Margin - 5
         Double_ExcelWidth = (Int(INT_Margin / 2)) * 0.25
         If INT_Margin Mod 2 <> 0 Then
@@ -191,7 +190,6 @@ EnterSelectError:
     Private Sub Txt_ExcelWidth_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Txt_ExcelWidth.Leave
         On Error GoTo LeaveSelectError
         Dim Double_ExcelWidth As Double
-        Dim Int_CADWidth As Double
         Dim INT_Char As Integer
 
         Double_ExcelWidth = Val(Txt_ExcelWidth.Text)
@@ -205,8 +203,7 @@ EnterSelectError:
         Else
             INT_Char = INT_Char + 5
         End If
-        Int_CADWidth = INT_Char * 0.75
-        Txt_CADWidth.Text = Int_CADWidth
+        Txt_CADWidth.Text = INT_Char * 0.75
 LeaveSelectError:
 
     End Sub
@@ -217,7 +214,6 @@ LeaveSelectError:
 
     Private Sub Frm_WidthAndHeight_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.Close()
-        oXL.XlsApp.Application.Visible = True
         oXL.XlsApp.Application.Visible = True
     End Sub
 End Class
