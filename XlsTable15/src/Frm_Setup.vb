@@ -50,11 +50,6 @@ LocErr:
 
         Dim NewKeyHandle As Integer
         Dim SecAttr As CommonModule.SECURITY_ATTRIBUTES
-        Const HKEY_CURRENT_USER As Integer = &H80000001
-        Const KEY_SET_VALUE As Integer = &H2
-        Const REG_OPTION_NON_VOLATILE As Integer = &H0
-        Const REG_SZ As Integer = 1
-        Const ERROR_SUCCESS As Integer = 0
         Dim VarStr As String
 
 
@@ -349,10 +344,6 @@ LocErr:
         Dim BufferSize As Integer
         Dim VarStr_Value As String
         Dim NewKeyHandle As Integer
-        Const HKEY_CURRENT_USER As Integer = &H80000001
-        Const KEY_QUERY_VALUE As Integer = &H1
-        Const REG_SZ As Integer = 1
-        Const ERROR_SUCCESS As Integer = 0
 
         ' These are reset before reading so that a missing registry value means "by layer".
         TextColorOpt = 0
